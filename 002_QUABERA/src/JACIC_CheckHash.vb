@@ -1,0 +1,11 @@
+Imports System.Runtime.InteropServices
+
+''' <summary>
+''' Declared without the Unicode modifier, so the path is marshalled as an ANSI string.
+''' </summary>
+<Serializable, ComVisible(True)>
+Public Class JACIC_CheckHash
+
+    Public Declare Function JACIC_CheckHashValue Lib "Plugins\JACIC_CheckHash.dll" (ByVal checkFile As String) As Integer
+
+End Class

@@ -1,0 +1,137 @@
+Imports QUABERA.clsConst
+
+Public Class cldTypeB07
+
+    Public Sub New()
+        MyBase.New(InputType.B, "【 ７ 】 内壁(構造)")
+
+        ' この呼び出しは、Windows フォーム デザイナで必要です。
+        InitializeComponent()
+
+        ' InitializeComponent() 呼び出しの後で初期化を追加します。
+        AddEvent()
+
+    End Sub
+
+    ''' <summary>
+    ''' 入力画面の情報を保存する
+    ''' </summary>
+    ''' <param name="pData"></param>
+    ''' <remarks></remarks>
+    Public Overrides Sub Save(ByVal pData As Inspection)
+
+        Dim Term As New B07
+        Dim W As Boolean = True
+
+        ' 調査結果
+        If W = Result1.Checked Then
+            Term.Result = 1
+        ElseIf W = Result2.Checked Then
+            Term.Result = 2
+        ElseIf W = Result3.Checked Then
+            Term.Result = 3
+        ElseIf W = Result4.Checked Then
+            Term.Result = 4
+        Else
+            ' 0 means nothing was selected; Read has no case for 0 and leaves the buttons as they
+            ' are.
+            Term.Result = 0
+        End If
+
+        ' 有無(1)
+        W = True
+        If W = Check1_1.Checked Then
+            Term.Check1 = 1
+        ElseIf W = Check1_2.Checked Then
+            Term.Check1 = 2
+            ' The location and depth are saved only when "有り" is chosen, so text typed under "無し"
+            ' is dropped.
+            Term.Check1_a = Check1_a.Text
+            Term.Check1_b = Check1_b.Text
+        Else
+            Term.Check1 = 0
+        End If
+
+        ' 有無(2)
+        W = True
+        If W = Check2_1.Checked Then
+            Term.Check2 = 1
+        ElseIf W = Check2_2.Checked Then
+            Term.Check2 = 2
+            Term.Check2_a = Check2_a.Text
+            Term.Check2_b = Check2_b.Text
+        Else
+            Term.Check2 = 0
+        End If
+
+        ' 写真
+        If pData.B07 IsNot Nothing Then
+            ' Carry the photos over from the previous record, because the new record replaces
+            ' pData.B07 whole and they would otherwise be lost.
+            Term.Photos = pData.B07.Photos
+        End If
+
+        ' 備考
+        Term.Bikou = Bikou.Text
+
+        ' セット
+        pData.B07 = Term
+
+    End Sub
+
+    ''' <summary>
+    ''' 入力画面に情報を復元する
+    ''' </summary>
+    ''' <param name="pData"></param>
+    ''' <remarks></remarks>
+    Public Overrides Sub Read(ByVal pData As Inspection)
+
+        ' With no saved record the controls keep whatever they already show.
+        If pData Is Nothing OrElse pData.B07 Is Nothing Then
+            Exit Sub
+        End If
+
+        With pData.B07
+
+            ' 調査結果
+            Select Case .Result
+                Case 1
+                    Result1.Checked = True
+                Case 2
+                    Result2.Checked = True
+                Case 3
+                    Result3.Checked = True
+                Case 4
+                    Result4.Checked = True
+            End Select
+
+            ' 有無(1)
+            Select Case .Check1
+                Case 1
+                    Check1_1.Checked = True
+                Case 2
+                    Check1_2.Checked = True
+                    ' The text boxes are filled only for code 2; otherwise they keep their current
+                    ' contents.
+                    Check1_a.Text = .Check1_a
+                    Check1_b.Text = .Check1_b
+            End Select
+
+            ' 有無(2)
+            Select Case .Check2
+                Case 1
+                    Check2_1.Checked = True
+                Case 2
+                    Check2_2.Checked = True
+                    Check2_a.Text = .Check2_a
+                    Check2_b.Text = .Check2_b
+            End Select
+
+            ' 備考
+            Bikou.Text = .Bikou
+
+        End With
+
+    End Sub
+
+End Class
