@@ -1,0 +1,6 @@
+''' <summary>
+''' メイン画面
+''' </summary>
+Public Class frmMain
+
+End Class
