@@ -7,7 +7,7 @@ Public Class cldTypeB17
     ' コンストラクタ
     '--------------------------------------------------------------------
     Public Sub New()
-        MyBase.New(clsConst.InputType.B, "【１９】 小屋組(雨水)")
+        MyBase.New(clsConst.InputType.B, clsConst.TypeB_Inspection17)
         InitializeComponent()
         AddEvent()
     End Sub
