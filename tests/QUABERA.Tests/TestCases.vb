@@ -56,6 +56,7 @@ Friend Module TestCases
             data.B02.Result = 1
             data.B02.Check1 = 2
             data.B02.Check1_a = "北側"
+            data.B02.Bikou = "土台の備考"
             data.B02.Photos = photos
             data.B03.Result = 2
             data.B24.Result = 3
