@@ -3,12 +3,6 @@ Imports QUABERA.clsConst
 Partial Public Class FrmPhotos
     Inherits System.Windows.Forms.Form
 
-    Public Property Type As Object
-    Public Property Bui As Object
-    Public Property Insp As Object
-    Public Property Path As Object
-
-
     ''' <summary>
     ''' Rebuilds the photo list from every grid row, including rows hidden by the category filter,
     ''' and replaces the Photos list of the part named by Bui.
@@ -105,6 +99,7 @@ Partial Public Class FrmPhotos
     ''' </summary>
     Private Sub cmbSelBui_SelectedValueChanged(sender As System.Object, e As System.EventArgs) Handles cmbSelBui.SelectedValueChanged
         Dim SelectBui As String = cmbSelBui.Items(cmbSelBui.SelectedIndex).ToString
+        Bui = SelectBui
         Me.CreateSelInsp()
         Me.CreatePhotoList(CStr(SelectBui), CType(Me.Insp, Integer))
     End Sub
@@ -186,6 +181,157 @@ Partial Public Class FrmPhotos
             btnMax.Enabled = Selected
             btnAll.Enabled = Selected
         End If
+    End Sub
+
+    ''' <summary>
+    ''' 部位の写真一覧を返す（setPhotos と同じ部位名とデータの対応）
+    ''' </summary>
+    Private Function getPhotos(ByVal bui As String) As List(Of Photo)
+        Select Case _Type
+            Case InputType.A
+                Select Case bui
+                    Case "基本情報" : Return _Data.Info.Photos
+                    Case "【 １ 】 基礎(構造)" : Return _Data.A01.Photos
+                    Case "【 ２ 】 床(構造)" : Return _Data.A02.Photos
+                    Case "【 ３ 】 柱及び梁(構造)" : Return _Data.A03.Photos
+                    Case "【 ４ 】 外壁１(構造)" : Return _Data.A04_1.Photos
+                    Case "【 ４ 】 外壁２(構造)" : Return _Data.A04_2.Photos
+                    Case "【 ５ 】 バルコニー(及び共用廊下)(構造)" : Return _Data.A05.Photos
+                    Case "【 ６ 】 内壁(構造)" : Return _Data.A06.Photos
+                    Case "【 ７ 】 天井(構造)" : Return _Data.A07.Photos
+                    Case "【 ８ 】 コンクリート圧縮強度(構造)" : Return _Data.A08.Photos
+                    Case "【 ９ 】 鉄筋探査(構造)" : Return _Data.A09.Photos
+                    Case "【１０】 外壁(雨水)" : Return _Data.A10.Photos
+                    Case "【１１】 内壁(雨水)" : Return _Data.A11.Photos
+                    Case "【１２】 天井(雨水)" : Return _Data.A12.Photos
+                    Case "【１３】 屋根(雨水)" : Return _Data.A13.Photos
+                    Case "【１４】 耐震性に関する書類の確認" : Return _Data.A14.Photos
+                    Case "【１５】 オプション設備配管【給水・給湯管】【排水管】【換気ダクト】" : Return _Data.A16.Photos
+                    Case "【１６】 オプション給排水設備・電気設備・ガス設備" : Return _Data.A17.Photos
+                End Select
+            Case InputType.B
+                Select Case bui
+                    Case "基本情報" : Return _Data.Info.Photos
+                    Case "【 １ 】 基礎(構造)" : Return _Data.B01.Photos
+                    Case "【 ２ 】 土台・床組(構造)" : Return _Data.B02.Photos
+                    Case "【 ３ 】 床(構造)" : Return _Data.B03.Photos
+                    Case "【 ４ 】 柱及び梁(構造)" : Return _Data.B04.Photos
+                    Case "【 ５ 】 外壁及び軒裏(構造)" : Return _Data.B05.Photos
+                    Case "【 ６ 】 バルコニー(構造)" : Return _Data.B06.Photos
+                    Case "【 ７ 】 内壁(構造)" : Return _Data.B07.Photos
+                    Case "【 ８ 】 天井(構造)" : Return _Data.B08.Photos
+                    Case "【 ９ 】 小屋組(下屋部分を含む)(構造)" : Return _Data.B09.Photos
+                    Case "【１０】 蟻害(構造)" : Return _Data.B10.Photos
+                    Case "【１１】 腐朽等(構造)" : Return _Data.B24.Photos
+                    Case "【１２】 鉄筋探査(構造)" : Return _Data.B11.Photos
+                    Case "【１３】 コンクリート圧縮強度(構造)" : Return _Data.B12.Photos
+                    Case "【１４】 外壁(雨水)" : Return _Data.B13.Photos
+                    Case "【１５】 軒裏(雨水)" : Return _Data.B14.Photos
+                    Case "【１６】 バルコニー(及び共用廊下)(雨水)" : Return _Data.B15.Photos
+                    Case "【１７】 内壁(雨水)" : Return _Data.B16.Photos
+                    Case "【１８】 天井(雨水)" : Return _Data.B17.Photos
+                    Case "【１９】 小屋組(雨水)" : Return _Data.B18.Photos
+                    Case "【２０】 屋根(雨水)" : Return _Data.B19.Photos
+                    Case "【２１】 耐震性に関する書類の確認" : Return _Data.B20.Photos
+                    Case "【２２】 オプション設備配管【給水・給湯管】【排水管】【換気ダクト】" : Return _Data.B22.Photos
+                    Case "【２３】 オプション給排水設備・電気設備・ガス設備" : Return _Data.B23.Photos
+                End Select
+        End Select
+        Return Nothing
+    End Function
+
+    ''' <summary>
+    ''' 調査項目の一覧を作る。先頭が「全て」で、続く項目の番号が写真の Check（ResetValue の Insp）になる。
+    ''' 部位は部位コンボで選ばれているもので、Bui は変えない。
+    ''' </summary>
+    Private Sub CreateSelInsp()
+        Dim count As Integer = 0
+        Select Case _Type
+            Case InputType.A
+                Select Case cmbSelBui.Text
+                    Case "【 ５ 】 バルコニー(及び共用廊下)(構造)", "【１１】 内壁(雨水)", "【１２】 天井(雨水)", "【１３】 屋根(雨水)"
+                        count = 1
+                    Case "【 ２ 】 床(構造)", "【 ３ 】 柱及び梁(構造)", "【１０】 外壁(雨水)", "【１６】 オプション給排水設備・電気設備・ガス設備"
+                        count = 2
+                    Case "【 ７ 】 天井(構造)"
+                        count = 3
+                    Case "【 １ 】 基礎(構造)", "【 ４ 】 外壁１(構造)", "【 ４ 】 外壁２(構造)", "【 ６ 】 内壁(構造)", "【１５】 オプション設備配管【給水・給湯管】【排水管】【換気ダクト】"
+                        count = 5
+                    Case "【 ９ 】 鉄筋探査(構造)"
+                        count = 6
+                    Case "【 ８ 】 コンクリート圧縮強度(構造)"
+                        count = 8
+                End Select
+            Case InputType.B
+                Select Case cmbSelBui.Text
+                    Case "【 ２ 】 土台・床組(構造)", "【 ６ 】 バルコニー(構造)", "【 ８ 】 天井(構造)", "【 ９ 】 小屋組(下屋部分を含む)(構造)", "【１０】 蟻害(構造)", "【１１】 腐朽等(構造)", "【１６】 バルコニー(及び共用廊下)(雨水)", "【１７】 内壁(雨水)", "【１８】 天井(雨水)", "【１９】 小屋組(雨水)"
+                        count = 1
+                    Case "【 ７ 】 内壁(構造)", "【１２】 鉄筋探査(構造)", "【１３】 コンクリート圧縮強度(構造)", "【１４】 外壁(雨水)", "【１５】 軒裏(雨水)", "【２０】 屋根(雨水)", "【２３】 オプション給排水設備・電気設備・ガス設備"
+                        count = 2
+                    Case "【 ３ 】 床(構造)"
+                        count = 3
+                    Case "【 ４ 】 柱及び梁(構造)"
+                        count = 4
+                    Case "【 １ 】 基礎(構造)", "【２２】 オプション設備配管【給水・給湯管】【排水管】【換気ダクト】"
+                        count = 5
+                    Case "【 ５ 】 外壁及び軒裏(構造)"
+                        count = 6
+                End Select
+        End Select
+
+        ' 項目を入れ替える間は選択変更の処理を動かさない
+        RemoveHandler cmbSelInsp.SelectedIndexChanged, AddressOf cmbSelInsp_SelectedIndexChanged
+        Me.cmbSelInsp.Items.Clear()
+        Me.cmbSelInsp.Items.Add("全て")
+        For i As Integer = 1 To count
+            Me.cmbSelInsp.Items.Add("調査項目（" & i & "）")
+        Next
+        AddHandler cmbSelInsp.SelectedIndexChanged, AddressOf cmbSelInsp_SelectedIndexChanged
+    End Sub
+
+    ''' <summary>
+    ''' 写真のファイルから一覧の画像を作る。ファイルが無いときは noimage。
+    ''' </summary>
+    Private Function CreateImage(ByVal path As String) As System.Drawing.Image
+        If Not IO.File.Exists(path) Then
+            Return My.Resources.noimage
+        End If
+        ' GDI+ はパスの \ を読み替えないので、ファイルはストリームで開く
+        Using fs As New IO.FileStream(path, IO.FileMode.Open, IO.FileAccess.Read)
+            Using img As System.Drawing.Image = System.Drawing.Image.FromStream(fs)
+                Return New System.Drawing.Bitmap(img)
+            End Using
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' 一覧の値（備考など）が変わったら物件データに書き戻す
+    ''' </summary>
+    Private Sub GrdvPhoto_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs)
+        If e.RowIndex < 0 Then Exit Sub
+        Call setPhotos()
+    End Sub
+
+    ''' <summary>
+    ''' 選択列のクリックで ✓ を付け外しする（列は読み取り専用なので値はここで変える）
+    ''' </summary>
+    Private Sub GrdvPhoto_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles GrdvPhoto.CellClick
+        If e.RowIndex < 0 OrElse e.ColumnIndex <> eCol.選択 Then Exit Sub
+        Dim cell As DataGridViewCell = GrdvPhoto.Rows(e.RowIndex).Cells(eCol.選択)
+        cell.Value = If(CStr(cell.Value) = "✓", "", "✓")
+        ' 最大値・すべては、調査項目を絞っていて選択中の写真があるときだけ使える
+        btnMax.Enabled = CInt(Insp) <> 0 AndAlso _
+            GrdvPhoto.Rows.Cast(Of DataGridViewRow).Any(Function(r) CStr(r.Cells(eCol.選択).Value) = "✓")
+        btnAll.Enabled = btnMax.Enabled
+    End Sub
+
+    ''' <summary>
+    ''' 削除：選んだ写真を部位の写真一覧から除く（一覧と物件データ）
+    ''' </summary>
+    Private Sub 削除ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 削除ToolStripMenuItem.Click
+        If GrdvPhoto.CurrentRow Is Nothing Then Exit Sub
+        GrdvPhoto.Rows.Remove(GrdvPhoto.CurrentRow)
+        Call setPhotos()
     End Sub
 
 End Class

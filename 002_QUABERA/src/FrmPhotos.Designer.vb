@@ -70,6 +70,7 @@ Partial Class FrmPhotos
         Me.GrdvPhoto.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.isSelect, Me.Image, Me.DataComment, Me.InputComment, Me.ファイル名, Me.Check, Me.CheckState, Me.Check_e, Me.Check_w, Me.Check_s, Me.Check_n, Me.Check_1, Me.Check_2, Me.Check_3, Me.Check_4, Me.Check_5, Me.NaiGai})
         Me.GrdvPhoto.Location = New System.Drawing.Point(80, 56)
         Me.GrdvPhoto.MultiSelect = False
+        Me.GrdvPhoto.ContextMenuStrip = Me.ContextMenuGrdvPhoto
         Me.GrdvPhoto.Name = "GrdvPhoto"
         Me.GrdvPhoto.RowTemplate.Height = 21
         Me.GrdvPhoto.ScrollBars = System.Windows.Forms.ScrollBars.Vertical

@@ -175,6 +175,21 @@ Public Class frmMain
 
 #Region "他の画面"
 
+    '写真ボタンクリック時：表示中の部位の写真一覧を開く
+    Private Sub btnPhotos_Click(sender As System.Object, e As System.EventArgs) Handles btnPhotos.Click
+        If Data Is Nothing Then Exit Sub
+        Dim objFrm As New FrmPhotos
+        objFrm.Type = Data.Info.Construction
+        objFrm.Data = Data
+        objFrm.Bui = CStr(Me.lstSection.SelectedItem)
+        objFrm.Insp = 0
+        objFrm.Path = CasePath
+        objFrm.tgFrmList = FrmList
+        objFrm.ShowDialog(Me)
+        '写真の備考・削除は入力画面を通らないので、閉じたら保存できるようにする
+        Me.btnSave.Enabled = True
+    End Sub
+
     '環境設定ボタンクリック時：閉じたら環境設定を読み直して物件一覧を作り直す
     Private Sub btnConfig_Click(sender As System.Object, e As System.EventArgs) Handles btnConfig.Click
         Dim objFrm As New frmConfig
