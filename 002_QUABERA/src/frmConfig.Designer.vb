@@ -63,6 +63,7 @@ Partial Class frmConfig
         Me.dgvDevice = New System.Windows.Forms.DataGridView()
         Me.Column1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Label11 = New System.Windows.Forms.Label()
+        Me.btnUpLoadModule = New System.Windows.Forms.Button()
         Me.Panel2.SuspendLayout()
         Me.InitialPanel.SuspendLayout()
         Me.Panel26.SuspendLayout()
@@ -458,6 +459,7 @@ Partial Class frmConfig
         '
         'TabPage3
         '
+        Me.TabPage3.Controls.Add(Me.btnUpLoadModule)
         Me.TabPage3.Controls.Add(Me.Label11)
         Me.TabPage3.Controls.Add(Me.dgvDevice)
         Me.TabPage3.Location = New System.Drawing.Point(4, 22)
@@ -497,6 +499,16 @@ Partial Class frmConfig
         Me.Label11.Size = New System.Drawing.Size(209, 12)
         Me.Label11.TabIndex = 14
         Me.Label11.Text = "調査に用いる端末名称を入力してください。"
+        '
+        'btnUpLoadModule
+        '
+        Me.btnUpLoadModule.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnUpLoadModule.Location = New System.Drawing.Point(352, 6)
+        Me.btnUpLoadModule.Name = "btnUpLoadModule"
+        Me.btnUpLoadModule.Size = New System.Drawing.Size(160, 23)
+        Me.btnUpLoadModule.TabIndex = 15
+        Me.btnUpLoadModule.Text = "端末へアプリをインストール"
+        Me.btnUpLoadModule.UseVisualStyleBackColor = True
         '
         'frmConfig
         '
@@ -568,4 +580,5 @@ Partial Class frmConfig
     Friend WithEvents Label11 As System.Windows.Forms.Label
     Friend WithEvents dgvDevice As DataGridView
     Friend WithEvents Column1 As DataGridViewTextBoxColumn
+    Friend WithEvents btnUpLoadModule As System.Windows.Forms.Button
 End Class

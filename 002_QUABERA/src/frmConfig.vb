@@ -245,7 +245,7 @@ Public Class frmConfig
     End Sub
 
     'モジュールアップロード
-    Private Sub btnUpLoadModule_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnUpLoadModule_Click(sender As System.Object, e As System.EventArgs) Handles btnUpLoadModule.Click
         Dim objFrm As New FrmUpLoadModule
         objFrm.ShowDialog()
     End Sub
