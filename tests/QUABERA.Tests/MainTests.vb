@@ -104,4 +104,25 @@ Public Class MainTests
         Next
     End Sub
 
+    <Fact>
+    Public Sub SettingsOpenFromTheMainWindowWhichThenListsTheNewFolder()
+        Dim other As String = TestCases.NewDataFolder()
+        TestCases.WriteCase(other, TestCases.NewCase(InputType.B, "別フォルダ邸"))
+        TestCases.NewDataFolder()
+        Dim main As New QUABERA.frmMain
+        main.Show()
+        Try
+            Assert.Empty(Find(Of ListBox)(main, "lstCase").Items)
+            Dialogs.Answer(Sub() Dialogs.Press(main, "btnConfig_Click"), pOther:=
+                Sub(f)
+                    Find(Of TextBox)(f, "txtSaveFolder").Text = other
+                    Dialogs.Answer(Sub() Dialogs.Press(f, "btnSave_Click"))
+                    f.Close()
+                End Sub)
+            Assert.Equal({"別フォルダ邸"}, Find(Of ListBox)(main, "lstCase").Items.Cast(Of String)())
+        Finally
+            main.Close()
+        End Try
+    End Sub
+
 End Class
