@@ -64,15 +64,15 @@ namespace QUABERA
 			{
 				case 4:
 					AppBit = Bit.x86;
-					exePath = Environment.CurrentDirectory + "\\" + "QUABERA" + ".x86" + ".exe";
+					exePath = Environment.CurrentDirectory + Path.DirectorySeparatorChar + "QUABERA" + ".x86" + ".exe";
 					break;
 				case 8:
 					AppBit = Bit.x64;
-					exePath = Environment.CurrentDirectory + "\\" + "QUABERA" + ".x64" + ".exe";
+					exePath = Environment.CurrentDirectory + Path.DirectorySeparatorChar + "QUABERA" + ".x64" + ".exe";
 					break;
 				default:
 					AppBit = Bit.x86;
-					exePath = Environment.CurrentDirectory + "\\" + "QUABERA" + ".x86" + ".exe";
+					exePath = Environment.CurrentDirectory + Path.DirectorySeparatorChar + "QUABERA" + ".x86" + ".exe";
 					break;
 			}
 
