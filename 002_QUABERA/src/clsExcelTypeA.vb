@@ -3642,7 +3642,7 @@ Public Class clsExcelTypeA
 							' failing.
 							Dim img As System.Drawing.Bitmap
 							If System.IO.File.Exists(strimg) Then
-								img = New System.Drawing.Bitmap(strimg)
+								img = New System.Drawing.Bitmap(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(strimg)))
 							Else
 								img = My.Resources.noimage
 							End If
@@ -3697,7 +3697,7 @@ Public Class clsExcelTypeA
 			RetValue = String.Empty
 		Else
 			'ファイル有り（撮影済）
-			img = New System.Drawing.Bitmap(pPath)
+			img = New System.Drawing.Bitmap(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(pPath)))
 			sPath = System.IO.Path.GetDirectoryName(pPath)
 			sName = System.IO.Path.GetFileName(pPath)
 
@@ -3727,7 +3727,10 @@ Public Class clsExcelTypeA
 			RetValue = sPath & "\thum_" & sName
 
 			' Save replaces an existing file of the same name with the newly encoded copy.
-			img.Save(RetValue, ieInfo, eps)
+			' Written through a FileStream: GDI+ itself maps no \ separators under Mono.
+			Using fs As New System.IO.FileStream(RetValue, System.IO.FileMode.Create)
+				img.Save(fs, ieInfo, eps)
+			End Using
 		End If
 
 		Return RetValue

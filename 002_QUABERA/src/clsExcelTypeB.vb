@@ -3522,7 +3522,7 @@ Public Class clsExcelTypeB
                         ' unreadable file at an existing path still throws and ends the whole
                         ' photo step.
                         If System.IO.File.Exists(thumPath) Then
-                            imgsrc = New Bitmap(thumPath)
+                            imgsrc = New Bitmap(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(thumPath)))
                         Else
                             ' The resource placeholder keeps the layout and numbering intact when
                             ' a photo file is missing.
@@ -3579,7 +3579,7 @@ Public Class clsExcelTypeB
             Return Ret
         End If
 
-        img = New Bitmap(pPath)
+        img = New Bitmap(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(pPath)))
         outPath = System.IO.Path.GetDirectoryName(pPath)
         fName = System.IO.Path.GetFileName(pPath)
 
@@ -3616,7 +3616,10 @@ Public Class clsExcelTypeB
         Ret = outPath & "\thum_" & fName
         ' If no JPEG encoder were found, myImageCodecInfo would stay Nothing. That failure
         ' surfaces here as an exception, which reaches the Try in 写真シート.
-        img.Save(Ret, myImageCodecInfo, myEncoderParameters)
+        ' Written through a FileStream: GDI+ itself maps no \ separators under Mono.
+        Using fs As New System.IO.FileStream(Ret, System.IO.FileMode.Create)
+            img.Save(fs, myImageCodecInfo, myEncoderParameters)
+        End Using
 
         Return Ret
     End Function
