@@ -190,6 +190,16 @@ Public Class frmMain
         Me.btnSave.Enabled = True
     End Sub
 
+    '帳票出力ボタンクリック時：入力画面の内容をデータに格納してから印刷画面を開く
+    Private Sub btnPrint_Click(sender As System.Object, e As System.EventArgs) Handles btnPrint.Click
+        If Data Is Nothing Then Exit Sub
+        For Each frm As cldBase In FrmList.Values
+            frm.Save(Data)
+        Next
+        Dim objFrm As New frmPrint(Data)
+        objFrm.ShowDialog(Me)
+    End Sub
+
     '環境設定ボタンクリック時：閉じたら環境設定を読み直して物件一覧を作り直す
     Private Sub btnConfig_Click(sender As System.Object, e As System.EventArgs) Handles btnConfig.Click
         Dim objFrm As New frmConfig
