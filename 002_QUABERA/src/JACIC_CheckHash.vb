@@ -6,6 +6,6 @@ Imports System.Runtime.InteropServices
 <Serializable, ComVisible(True)>
 Public Class JACIC_CheckHash
 
-    Public Declare Function JACIC_CheckHashValue Lib "Plugins\JACIC_CheckHash.dll" (ByVal checkFile As String) As Integer
+    Public Declare Function JACIC_CheckHashValue Lib "Plugins\JACIC_CheckHash.dll" (<MarshalAs(UnmanagedType.LPStr)> ByVal checkFile As String) As Integer
 
 End Class

@@ -44,7 +44,11 @@ Public Class FileInfo
     End Sub
 
     Public Sub CopyTo(ByVal destFileName As String, ByVal flag As Integer)
-        File.Copy(FullPath, destFileName, flag)
+        ' CopyNewer copies only over an older destination; CopyFailExists never overwrites.
+        If (flag And CopyNewer) <> 0 AndAlso File.Exists(destFileName) AndAlso File.GetLastWriteTimeUtc(destFileName) >= File.GetLastWriteTimeUtc(FullPath) Then
+            Exit Sub
+        End If
+        File.Copy(FullPath, destFileName, (flag And CopyFailExists) = 0)
     End Sub
 
     Public ReadOnly Property IsReadOnly() As Boolean

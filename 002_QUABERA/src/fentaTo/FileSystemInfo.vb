@@ -24,8 +24,10 @@ Public Class FileSystemInfo
     Protected MAX_PATH As Integer = 260
     Protected Const FILE_ATTRIBUTE_DIRECTORY As UInt32 = &H10
 
-    Protected Declare Unicode Function FentaToCheckDevicePathName Lib "Plugins\x64\fentaToUtil.DLL" (ByVal path_name As String) As Boolean
-    Protected Declare Unicode Function FentaToGetStatus Lib "Plugins\x64\fentaToUtil.DLL" (ByVal path_name As String, ByRef find_data As WIN32_FIND_DATA) As Boolean
+    ' MarshalAs passes the path by value; a bare Declare String goes ByRef as VBByRefStr, which
+    ' Mono sends as UTF-8 and copies back cut short when the path is not ASCII.
+    Protected Declare Unicode Function FentaToCheckDevicePathName Lib "Plugins\x64\fentaToUtil.DLL" (<MarshalAs(UnmanagedType.LPWStr)> ByVal path_name As String) As Boolean
+    Protected Declare Unicode Function FentaToGetStatus Lib "Plugins\x64\fentaToUtil.DLL" (<MarshalAs(UnmanagedType.LPWStr)> ByVal path_name As String, ByRef find_data As WIN32_FIND_DATA) As Boolean
     Public Sub New()
         OriginalPath = ""
         FullPath = ""
@@ -51,10 +53,10 @@ Public Class FileSystemInfo
         Directory.CheckInvalidPathName(path_name, False)
         _attributes = CType(find_data.dwFileAttributes, FileAttributes)
         ' The high word moves into the upper 32 bits. For example, high 1 and low 0 give
-        ' 4294967296 ticks. FromFileTime already returns local time.
-        _creation_time = DateTime.FromFileTime(CType((CLng(find_data.ftCreationTime.dwHighDateTime) << 32) + find_data.ftCreationTime.dwLowDateTime, Long)).ToLocalTime
-        _last_access_time = DateTime.FromFileTime(CType((CLng(find_data.ftLastAccessTime.dwHighDateTime) << 32) + find_data.ftLastAccessTime.dwLowDateTime, Long)).ToLocalTime
-        _last_write_time = DateTime.FromFileTime(CType((CLng(find_data.ftLastWriteTime.dwHighDateTime) << 32) + find_data.ftLastWriteTime.dwLowDateTime, Long)).ToLocalTime
+        ' 4294967296 ticks. The times are kept as UTC, as the setters store them.
+        _creation_time = DateTime.FromFileTimeUtc(CType((CLng(find_data.ftCreationTime.dwHighDateTime) << 32) + find_data.ftCreationTime.dwLowDateTime, Long))
+        _last_access_time = DateTime.FromFileTimeUtc(CType((CLng(find_data.ftLastAccessTime.dwHighDateTime) << 32) + find_data.ftLastAccessTime.dwLowDateTime, Long))
+        _last_write_time = DateTime.FromFileTimeUtc(CType((CLng(find_data.ftLastWriteTime.dwHighDateTime) << 32) + find_data.ftLastWriteTime.dwLowDateTime, Long))
         ' Size is split in two words: nFileSizeHigh 1 and nFileSizeLow 16 give 4294967312 bytes.
         _length = (CType(find_data.nFileSizeHigh, Long) << 32) Or find_data.nFileSizeLow
         OriginalPath = System.IO.Path.Combine(path_name, find_data.cFileName)
@@ -74,9 +76,9 @@ Public Class FileSystemInfo
         If FentaToGetStatus(FullPath, find_data) = True Then
             _read_flag = True
             _attributes = CType(find_data.dwFileAttributes, FileAttributes)
-            _creation_time = DateTime.FromFileTime(CType((CLng(find_data.ftCreationTime.dwHighDateTime) << 32) + find_data.ftCreationTime.dwLowDateTime, Long))
-            _last_access_time = DateTime.FromFileTime(CType((CLng(find_data.ftLastAccessTime.dwHighDateTime) << 32) + find_data.ftLastAccessTime.dwLowDateTime, Long))
-            _last_write_time = DateTime.FromFileTime(CType((CLng(find_data.ftLastWriteTime.dwHighDateTime) << 32) + find_data.ftLastWriteTime.dwLowDateTime, Long))
+            _creation_time = DateTime.FromFileTimeUtc(CType((CLng(find_data.ftCreationTime.dwHighDateTime) << 32) + find_data.ftCreationTime.dwLowDateTime, Long))
+            _last_access_time = DateTime.FromFileTimeUtc(CType((CLng(find_data.ftLastAccessTime.dwHighDateTime) << 32) + find_data.ftLastAccessTime.dwLowDateTime, Long))
+            _last_write_time = DateTime.FromFileTimeUtc(CType((CLng(find_data.ftLastWriteTime.dwHighDateTime) << 32) + find_data.ftLastWriteTime.dwLowDateTime, Long))
             _length = (CLng(find_data.nFileSizeHigh) << 32) Or find_data.nFileSizeLow
         End If
 

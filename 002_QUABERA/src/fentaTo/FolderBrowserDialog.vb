@@ -13,8 +13,8 @@ Public Class FolderBrowserDialog
     ''' Declare Unicode marshals the string arguments as UTF-16.
     ''' </summary>
     Protected Declare Unicode Function FentaToOpenFolderDialog Lib "Plugins\x64\fentaToUtil.DLL" (ByVal wnd As IntPtr, _
-                       ByVal title As String, _
-                       ByVal folder As String, _
+                       <MarshalAs(UnmanagedType.LPWStr)> ByVal title As String, _
+                       <MarshalAs(UnmanagedType.LPWStr)> ByVal folder As String, _
                        ByVal filename As Text.StringBuilder, _
                        ByVal length As Int32, _
                        ByVal flag As Int32) As Boolean
