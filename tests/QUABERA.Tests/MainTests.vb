@@ -66,7 +66,11 @@ Public Class MainTests
             Dim first As Form = ShowSection(main, pFirstLabel)
             Assert.Equal(If(pType = InputType.A, written.A02.Bikou, written.B02.Bikou), Find(Of TextBox)(first, "Bikou").Text)
 
+            ' 保存 waits for a change on a screen (the events that AddEvent registers).
+            Dim btnSave As Button = Find(Of Button)(main, "btnSave")
+            Assert.False(btnSave.Enabled)
             Find(Of TextBox)(first, "Bikou").Text = "書き換えた備考"
+            Assert.True(btnSave.Enabled)
             Find(Of RadioButton)(ShowSection(main, pSecondLabel), "Result3").Checked = True
             Assert.Equal({"保存しました。"}, Dialogs.Answer(Sub() Dialogs.Press(main, "btnSave_Click")))
         Finally
