@@ -126,6 +126,8 @@ Public Class frmMain
     Private Sub AddScreen(ByVal pLabel As String, ByVal pForm As cldBase)
         pForm.TopLevel = False
         pForm.Visible = False
+        '表示したときにフォーカスが先頭のラジオボタンに入ると、そのボタンが選ばれてしまうので、備考欄に置いておく
+        pForm.ActiveControl = pForm.Controls.Find("Bikou", True)(0)
         Me.pnlInput.Controls.Add(pForm)
         AddHandler pForm.InputChanged, AddressOf Screen_InputChanged
         FrmList.Add(pLabel, pForm)
