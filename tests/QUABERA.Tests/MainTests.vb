@@ -129,4 +129,22 @@ Public Class MainTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub PrintOpensForTheCaseWithTheScreensSaved()
+        TestCases.WriteCase(TestCases.NewDataFolder(), TestCases.NewCase(InputType.A, "印刷邸"))
+        Dim main As QUABERA.frmMain = OpenInMain("印刷邸")
+        Dim printed As QUABERA.Inspection = Nothing
+        Try
+            Find(Of TextBox)(ShowSection(main, TypeA_Inspection02), "Bikou").Text = "印刷前の備考"
+            Dialogs.Answer(Sub() Dialogs.Press(main, "btnPrint_Click"), pOther:=
+                Sub(f)
+                    printed = CType(f.GetType().GetField("Data", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f), QUABERA.Inspection)
+                    f.Close()
+                End Sub)
+        Finally
+            main.Close()
+        End Try
+        Assert.Equal("印刷前の備考", printed.A02.Bikou)
+    End Sub
+
 End Class
