@@ -4,20 +4,10 @@
 Public Class cldBase
     Inherits System.Windows.Forms.Form
 
-    Private _InputType As clsConst.InputType   '物件タイプ（Ａ・Ｂ）
-    Private _Title As String                   '部位名
-
     ''' <summary>
     ''' 入力項目が変更されたとき（AddEvent で登録した項目）
     ''' </summary>
     Public Event InputChanged As EventHandler
-
-    ''' <summary>
-    ''' デザイナ用
-    ''' </summary>
-    Protected Sub New()
-        MyBase.New()
-    End Sub
 
     ''' <summary>
     ''' コンストラクタ
@@ -26,22 +16,8 @@ Public Class cldBase
     ''' <param name="pTitle">部位名</param>
     Public Sub New(ByVal pType As clsConst.InputType, ByVal pTitle As String)
         MyBase.New()
-        _InputType = pType
-        _Title = pTitle
         Me.Text = pTitle
     End Sub
-
-    Public ReadOnly Property InputType As clsConst.InputType
-        Get
-            Return _InputType
-        End Get
-    End Property
-
-    Public ReadOnly Property Title As String
-        Get
-            Return _Title
-        End Get
-    End Property
 
     ''' <summary>
     ''' 各入力項目（ラジオボタン・チェックボックス・テキストボックス）に変更イベントを登録する
