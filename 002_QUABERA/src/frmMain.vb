@@ -9,6 +9,7 @@ Public Class frmMain
 
     Private Data As Inspection                                  '開いている物件データ
     Private CasePath As String                                  '開いている物件のフォルダ
+    Private CaseFolder As String                                '物件一覧のデータフォルダ（環境設定のデータフォルダ\SAVE）
     Private FrmList As New Dictionary(Of String, Form)          '部位毎の入力画面（キーは部位名）
 
 #Region "物件一覧"
@@ -18,27 +19,19 @@ Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' データフォルダ（環境設定のデータフォルダ\SAVE）
-    ''' </summary>
-    Private Function DataFolder() As String
-        Return New clsConfig().Load().FolderInfo.SaveFolder & "\" & SAVE_DIR
-    End Function
-
-    ''' <summary>
     ''' データフォルダにある物件（SAVE.xml のあるフォルダ）を一覧にする
     ''' </summary>
     Private Sub ShowCaseList()
         Me.lstCase.Items.Clear()
-        Dim folder As String
         Try
-            folder = DataFolder()
+            CaseFolder = New clsConfig().Load().FolderInfo.SaveFolder & "\" & SAVE_DIR
         Catch ex As Exception
             MsgBox("環境設定ファイルが壊れています。" & vbCrLf & _
                    "[config.xml]を削除し、再度、実行してください。", MsgBoxStyle.SystemModal)
             Exit Sub
         End Try
-        If Not Directory.Exists(folder) Then Exit Sub
-        For Each dir As String In Directory.GetDirectories(folder)
+        If Not Directory.Exists(CaseFolder) Then Exit Sub
+        For Each dir As String In Directory.GetDirectories(CaseFolder)
             If File.Exists(Path.Combine(dir, SAVE_FILE)) Then
                 Me.lstCase.Items.Add(Path.GetFileName(dir))
             End If
@@ -60,7 +53,7 @@ Public Class frmMain
     ''' </summary>
     ''' <param name="pName">物件のフォルダ名（建物名称）</param>
     Private Sub OpenCase(ByVal pName As String)
-        Dim wPath As String = DataFolder() & "\" & pName
+        Dim wPath As String = CaseFolder & "\" & pName
         Using sr As New StreamReader(wPath & "\" & SAVE_FILE, System.Text.Encoding.UTF8)
             Data = CType(New XmlSerializer(GetType(Inspection)).Deserialize(sr), Inspection)
         End Using
@@ -150,12 +143,19 @@ Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' 物件を保存する：各入力画面の内容をデータに格納し、SAVE.xml に書き込む
+    ''' 各入力画面の内容をデータに格納する
     ''' </summary>
-    Private Sub SaveCase()
+    Private Sub SaveScreens()
         For Each frm As cldBase In FrmList.Values
             frm.Save(Data)
         Next
+    End Sub
+
+    ''' <summary>
+    ''' 物件を保存する：各入力画面の内容をデータに格納し、SAVE.xml に書き込む
+    ''' </summary>
+    Private Sub SaveCase()
+        Call SaveScreens()
         Using sw As New StreamWriter(CasePath & "\" & SAVE_FILE, False, System.Text.Encoding.UTF8)
             Call New XmlSerializer(GetType(Inspection)).Serialize(sw, Data)
         End Using
@@ -195,9 +195,7 @@ Public Class frmMain
     '帳票出力ボタンクリック時：入力画面の内容をデータに格納してから印刷画面を開く
     Private Sub btnPrint_Click(sender As System.Object, e As System.EventArgs) Handles btnPrint.Click
         If Data Is Nothing Then Exit Sub
-        For Each frm As cldBase In FrmList.Values
-            frm.Save(Data)
-        Next
+        Call SaveScreens()
         Dim objFrm As New frmPrint(Data)
         objFrm.ShowDialog(Me)
     End Sub
