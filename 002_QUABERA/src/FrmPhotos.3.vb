@@ -296,12 +296,8 @@ Partial Public Class FrmPhotos
         If Not IO.File.Exists(path) Then
             Return My.Resources.noimage
         End If
-        ' GDI+ はパスの \ を読み替えないので、ファイルはストリームで開く
-        Using fs As New IO.FileStream(path, IO.FileMode.Open, IO.FileAccess.Read)
-            Using img As System.Drawing.Image = System.Drawing.Image.FromStream(fs)
-                Return New System.Drawing.Bitmap(img)
-            End Using
-        End Using
+        ' GDI+ はパスの \ を読み替えないので、clsExcelTypeA/B と同じくファイルの中身から作る
+        Return New System.Drawing.Bitmap(New IO.MemoryStream(IO.File.ReadAllBytes(path)))
     End Function
 
     ''' <summary>
