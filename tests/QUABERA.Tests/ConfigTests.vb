@@ -7,7 +7,7 @@ Imports System.IO
 Public Class ConfigTests
 
     Private Shared Function Ctl(ByVal pForm As Form, ByVal pName As String) As Control
-        Return pForm.Controls.Find(pName, True)(0)
+        Return MainTests.Find(Of Control)(pForm, pName)
     End Function
 
     Private Shared Function Check(ByVal pForm As Form, ByVal pName As String) As Boolean
