@@ -476,7 +476,7 @@ Partial Public Class FrmPhotos
                             Case 2
                                 _Data.B07.Check2 = pPhoto.CheckState
                                 _Data.B07.Check2_a = pPhoto.Check_1
-                                _Data.B07.Check2_a = pPhoto.Check_2
+                                _Data.B07.Check2_b = pPhoto.Check_2
                         End Select
                     Case "【 ８ 】 天井(構造)"
                         Select Case Insp

@@ -15,16 +15,19 @@ Public Class PhotoTests
     End Function
 
     ''' <summary>
-    ''' Opens a type-A case whose 床 photos 2 and 3 are item 2, shows 床 and opens the photo
-    ''' screen; pTest runs while it is open. Returns the main window (still open) and the case folder.
+    ''' Opens a type-A case whose 床 photos 2 and 3 are item 2 (or pData), shows 床 (or pLabel) and
+    ''' opens the photo screen; pTest runs while it is open. Returns the main window (still open)
+    ''' and the case folder.
     ''' </summary>
-    Private Shared Function WithPhotos(ByVal pTest As Action(Of QUABERA.FrmPhotos), ByRef pCaseFolder As String) As QUABERA.frmMain
-        Dim data As QUABERA.Inspection = TestCases.NewCase(InputType.A, "写真邸")
-        data.A02.Photos(1).Check = 2
-        data.A02.Photos(2).CheckState = "2"
+    Private Shared Function WithPhotos(ByVal pTest As Action(Of QUABERA.FrmPhotos), ByRef pCaseFolder As String, Optional ByVal pData As QUABERA.Inspection = Nothing, Optional ByVal pLabel As String = TypeA_Inspection02) As QUABERA.frmMain
+        Dim data As QUABERA.Inspection = If(pData, TestCases.NewCase(InputType.A, "写真邸"))
+        If pData Is Nothing Then
+            data.A02.Photos(1).Check = 2
+            data.A02.Photos(2).CheckState = "2"
+        End If
         pCaseFolder = TestCases.WriteCase(TestCases.NewDataFolder(), data)
-        Dim main As QUABERA.frmMain = MainTests.OpenInMain("写真邸")
-        MainTests.ShowSection(main, TypeA_Inspection02)
+        Dim main As QUABERA.frmMain = MainTests.OpenInMain(data.Info.TatemonoName)
+        MainTests.ShowSection(main, pLabel)
         Dim failure As Exception = Nothing
         Dialogs.Answer(Sub() Dialogs.Press(main, "btnPhotos_Click"), pOther:=
             Sub(f)
@@ -81,6 +84,20 @@ Public Class PhotoTests
                        Assert.Equal("20 , 30", MainTests.Find(Of TextBox)(screen, "Check2_b").Text)
                        Assert.Equal({False, True, True}, data.A02.Photos.Select(Function(p) p.SelPict))
                    End Sub, caseFolder).Close()
+    End Sub
+
+    <Fact>
+    Public Sub MergesBothSubChecksOfTypeBInnerWallItem2()
+        Dim data As QUABERA.Inspection = TestCases.NewCase(InputType.B, "内壁邸")
+        data.B07.Photos = data.B02.Photos
+        Dim caseFolder As String = Nothing
+        WithPhotos(Sub(f)
+                       MainTests.Find(Of ComboBox)(f, "cmbSelInsp").SelectedIndex = 2
+                       Dialogs.Press(f, "GrdvPhoto_CellClick", New DataGridViewCellEventArgs(QUABERA.FrmPhotos.eCol.選択, 2))
+                       Dialogs.Press(f, "btnMax_Click")
+                       Dim merged As QUABERA.Inspection = CType(f.Data, QUABERA.Inspection)
+                       Assert.Equal({"位置3", "30"}, {merged.B07.Check2_a, merged.B07.Check2_b})
+                   End Sub, caseFolder, data, TypeB_Inspection07).Close()
     End Sub
 
     <Fact>
