@@ -135,7 +135,7 @@ Public Class FrmUpLoadModule
         ConnectCheck = CONNECT.OFFLINE
 
         '接続を確認する
-        prc.StartInfo.Arguments = "/c " + Application.StartupPath + "\Plugins\" + mADB_exe + " devices"
+        prc.StartInfo.Arguments = "/c """"" + Application.StartupPath + "\Plugins\" + mADB_exe + """ devices"""
 
         '起動
         prc.Start()
@@ -214,7 +214,7 @@ Public Class FrmUpLoadModule
         Try
 
             ' "-r" lets adb replace a package that is already installed on the device.
-            prc.StartInfo.Arguments = "/c " + Application.StartupPath + "\Plugins\" + mADB_exe + " install -r " + mModulePath
+            prc.StartInfo.Arguments = "/c """"" + Application.StartupPath + "\Plugins\" + mADB_exe + """ install -r """ + mModulePath + """"""
 
             '起動
             prc.Start()

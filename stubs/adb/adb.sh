@@ -1,9 +1,10 @@
 #!/bin/sh
 # Stand-in for the survey device and adb (Android Debug Bridge) talking to it. It also serves as
-# the command interpreter %ComSpec%, which FrmUpLoadModule starts as "/c <Plugins>\adb.exe <command>".
+# the command interpreter %ComSpec%, which FrmUpLoadModule starts as "/c ""<Plugins>\adb.exe" <command>"";
+# Mono hands that line on as one argument, which is split again here.
 # The device is attached while ADB_DEVICE_DIR names an existing folder; that folder stands for the
 # device, and "install" copies the package into it. Lines end with CR LF, as on Windows.
-[ "$1" = "/c" ] && shift 2
+[ "$1" = "/c" ] && { shift; set -- $*; shift; }
 crlf() { printf '%s\r\n' "$@"; }
 attached() { [ -n "$ADB_DEVICE_DIR" ] && [ -d "$ADB_DEVICE_DIR" ]; }
 case "$1" in
