@@ -146,9 +146,12 @@ Public Class cldTypeA04_2
                     Result4.Checked = True
                 Case Else
                     ' Any stored value outside 1 to 4, including the 0 that Save writes when
-                    ' nothing is chosen, reloads as "対象部位なし", so an unanswered result does not
-                    ' round-trip.
-                    Result4.Checked = True
+                    ' nothing is chosen, reloads with no button selected, so an unanswered result
+                    ' round-trips.
+                    Result1.Checked = False
+                    Result2.Checked = False
+                    Result3.Checked = False
+                    Result4.Checked = False
             End Select
 
             'ひび割れ
