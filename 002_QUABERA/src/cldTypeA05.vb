@@ -70,10 +70,12 @@ Public Class cldTypeA05
                 Case 2 : Result2.Checked = True
                 Case 3 : Result3.Checked = True
                 Case 4 : Result4.Checked = True
-                ' A result saved as 0 (nothing selected) reloads as Result4, so saving and reading
-                ' back turns no answer into Result4.
+                ' A result saved as 0 (nothing selected) reloads with no result option selected.
                 Case Else
-                    Result4.Checked = True
+                    Result1.Checked = False
+                    Result2.Checked = False
+                    Result3.Checked = False
+                    Result4.Checked = False
             End Select
 
             ' A Check1 of 0 leaves both buttons and the location boxes as they already are on
