@@ -146,9 +146,9 @@ Public Class cldTypeA06
                 Case 4
                     '  対象部位なし
                     Result4.Checked = True
-                ' Any code outside 1 to 3, including 0 saved when nothing was chosen, comes back
-                ' as "no target part".
-                Case Else
+                ' Any code below 0 or above 4 comes back as "no target part". 0, saved when
+                ' nothing was chosen, leaves the result unchosen.
+                Case Is < 0, Is > 4
                     '  対象部位なし
                     Result4.Checked = True
             End Select
