@@ -128,10 +128,13 @@ Public Class cldTypeA09
                     Result3.Checked = True
                 Case 4
                     Result4.Checked = True
-                ' A stored 0 or any unknown code also checks Result4, so saving again after
-                ' loading writes 4 where the record held 0.
+                ' A stored 0 or any unknown code clears all four radios, so saving again after
+                ' loading writes 0.
                 Case Else
-                    Result4.Checked = True
+                    Result1.Checked = False
+                    Result2.Checked = False
+                    Result3.Checked = False
+                    Result4.Checked = False
             End Select
             ' Codes other than 1 or 2 leave both radios as they are, and the same holds for Check2
             ' to Check7 below.
