@@ -76,8 +76,11 @@ Public Class cldTypeA10
             Case 4
                 Result4.Checked = True
             Case Else
-                ' A stored 0 (nothing chosen on save) or any unknown value reloads as Result4.
-                Result4.Checked = True
+                ' A stored 0 (nothing chosen on save) or any unknown value reloads with no result chosen.
+                Result1.Checked = False
+                Result2.Checked = False
+                Result3.Checked = False
+                Result4.Checked = False
         End Select
 
         'チェック項目１
