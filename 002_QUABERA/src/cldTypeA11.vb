@@ -55,9 +55,9 @@ Public Class cldTypeA11
             Case 2 : Result2.Checked = True
             Case 3 : Result3.Checked = True
             Case 4 : Result4.Checked = True
-            ' An unknown code, including 0 saved when nothing was selected, loads as Result4, so
-            ' saving again stores 4 instead of 0.
-            Case Else : Result4.Checked = True
+            ' An unknown code, including 0 saved when nothing was selected, loads with no option
+            ' selected, so saving again stores 0.
+            Case Else : Result1.Checked = False : Result2.Checked = False : Result3.Checked = False : Result4.Checked = False
         End Select
 
         Select Case wO.Check1
