@@ -58,9 +58,12 @@ Public Class cldTypeA12
             Case 4
                 Result4.Checked = True
             Case Else
-                ' Any stored value other than 1 to 4, including 0 for nothing chosen, loads as
-                ' Result4, so saving again stores 4.
-                Result4.Checked = True
+                ' Any stored value other than 1 to 4, including 0 for nothing chosen, leaves
+                ' every result unselected, so saving again stores 0.
+                Result1.Checked = False
+                Result2.Checked = False
+                Result3.Checked = False
+                Result4.Checked = False
         End Select
 
         Select Case _A12.Check1
