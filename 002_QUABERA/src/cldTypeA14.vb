@@ -114,9 +114,11 @@ Public Class cldTypeA14
             Case 3
                 Result3.Checked = True
             ' Any other value, including the 0 that Save writes when nothing was chosen, shows as
-            ' Result3 on load.
+            ' no button chosen on load.
             Case Else
-                Result3.Checked = True
+                Result1.Checked = False
+                Result2.Checked = False
+                Result3.Checked = False
         End Select
         ' Unlike Result, a value outside the known cases leaves these buttons as they were. The
         ' same holds for Check4 and Check7.
