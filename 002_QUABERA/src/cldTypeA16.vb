@@ -129,10 +129,13 @@ Public Class cldTypeA16
                     Result3.Checked = True
                 Case 4
                     Result4.Checked = True
-                ' An unset value (0) or any other value selects Result4, so reading and then
-                ' saving turns 0 into 4.
+                ' An unset value (0) or any other value clears the result buttons, so reading and
+                ' then saving keeps 0.
                 Case Else
-                    Result4.Checked = True
+                    Result1.Checked = False
+                    Result2.Checked = False
+                    Result3.Checked = False
+                    Result4.Checked = False
             End Select
 
             ' Values other than 1 or 2 leave these radio buttons and the text box unchanged.
