@@ -72,10 +72,13 @@ Public Class cldTypeA17
                     Result3.Checked = True
                 Case 4
                     Result4.Checked = True
-                ' Any other value, including 0 saved for no selection, shows Result4, so the next
-                ' save stores 4.
+                ' Any other value, including 0 saved for no selection, clears all four, so the next
+                ' save stores 0.
                 Case Else
-                    Result4.Checked = True
+                    Result1.Checked = False
+                    Result2.Checked = False
+                    Result3.Checked = False
+                    Result4.Checked = False
             End Select
 
             '調査内容'
