@@ -107,10 +107,13 @@ Public Class cldTypeB22
                     Result3.Checked = True
                 Case 4
                     Result4.Checked = True
-                ' Any value other than 1 to 4 loads as 対象部位なし, so a result saved as Nothing comes
-                ' back as option 4.
+                ' Any value other than 1 to 4 loads with no result button selected, so a result
+                ' saved as Nothing comes back empty.
                 Case Else
-                    Result4.Checked = True
+                    Result1.Checked = False
+                    Result2.Checked = False
+                    Result3.Checked = False
+                    Result4.Checked = False
             End Select
 
             ' There is no Case Else, so a value other than 1 or 2 leaves these buttons and the
