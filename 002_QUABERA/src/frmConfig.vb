@@ -117,7 +117,7 @@ Public Class frmConfig
                 Exit Sub
             End If
 
-            objConfig.FolderInfo.SaveFolder = Me.txtSaveFolder.Text
+            objConfig.FolderInfo.SaveFolder = Me.txtSaveFolder.Text.Trim
 
 
             '■初期値として使用する
@@ -248,6 +248,7 @@ Public Class frmConfig
     Private Sub btnUpLoadModule_Click(sender As System.Object, e As System.EventArgs) Handles btnUpLoadModule.Click
         Dim objFrm As New FrmUpLoadModule
         objFrm.ShowDialog()
+        objFrm.Dispose()
     End Sub
 
     Private Sub rdoInitialFalse_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles rdoInitialFalse.CheckedChanged
