@@ -467,7 +467,7 @@ Public Class frmPrint
     ''' <remarks></remarks>
     Private Async Sub btnExcel_Click(sender As System.Object, e As System.EventArgs) Handles btnExcel.Click
         Dim _printNames As New List(Of String)
-        Dim processingForm As frmProcessing
+        Dim processingForm As frmProcessing = Nothing
         Dim ExcelControl As clsExcel
 
         Try
@@ -536,8 +536,8 @@ Public Class frmPrint
                             System.IO.File.Delete(sfdExcel.FileName)
                         End If
                         System.IO.File.Move(ExcelControl.OutputExcel, sfdExcel.FileName)
+                        MsgBox("出力しました。", MsgBoxStyle.SystemModal)
                     End If
-                    MsgBox("出力しました。", MsgBoxStyle.SystemModal)
                 Catch exSub As Exception
                     MsgBox("Excel出力に失敗しました。" & vbCrLf & vbCrLf & "出力先の同名ファイルが、開かれている可能性が有ります。", MsgBoxStyle.SystemModal)
                 End Try
@@ -549,6 +549,7 @@ Public Class frmPrint
         Catch ex As Exception
             ' Catches any failure while building the sheets, including the Case Else exception,
             ' and shows its message.
+            If processingForm IsNot Nothing AndAlso Not processingForm.IsDisposed Then processingForm.Close()
             MsgBox(ex.Message, MsgBoxStyle.SystemModal)
         End Try
     End Sub
@@ -561,7 +562,7 @@ Public Class frmPrint
     ''' <param name="e"></param>
     ''' <remarks></remarks>
     Private Async Sub btnPreview_Click(sender As System.Object, e As System.EventArgs) Handles btnPreview.Click
-        Dim processingForm As frmProcessing
+        Dim processingForm As frmProcessing = Nothing
         Dim ExcelControl As clsExcel
         Dim _printNames As New List(Of String)
 
@@ -642,13 +643,18 @@ Public Class frmPrint
                         End If
                     Catch ex As InvalidOperationException
                         MessageBox.Show(ex.Message, "エラー", MessageBoxButtons.OK)
+                    Finally
+                        p.Dispose()
                     End Try
 
+                Else
+                    MsgBox("PDFファイルの作成に失敗しました。", MsgBoxStyle.SystemModal)
                 End If
             Else
                 MsgBox("ファイルの作成に失敗しました。", MsgBoxStyle.SystemModal)
             End If
         Catch ex As Exception
+            If processingForm IsNot Nothing AndAlso Not processingForm.IsDisposed Then processingForm.Close()
             MsgBox(ex.Message, MsgBoxStyle.SystemModal)
         End Try
 
