@@ -79,9 +79,9 @@ Public Class cldTypeA02
             Case 2 : Result2.Checked = True
             Case 3 : Result3.Checked = True
             Case 4 : Result4.Checked = True
-            ' Any other value, including the 0 that Save writes when nothing was chosen, shows as
-            ' Result4.
-            Case Else : Result4.Checked = True
+            ' Any other value, including the 0 that Save writes when nothing was chosen, shows no
+            ' result chosen.
+            Case Else : Result1.Checked = False : Result2.Checked = False : Result3.Checked = False : Result4.Checked = False
         End Select
         '-----------------------------------------------------------------------------------
         '   劣化事項等 1

@@ -76,9 +76,12 @@ Public Class cldTypeA03
                     Result3.Checked = True
                 Case 4
                     Result4.Checked = True
-                ' A Result of 0 or any unknown value shows as Result4, so saving again stores 4.
+                ' A Result of 0 or any unknown value shows no result chosen, so saving again stores 0.
                 Case Else
-                    Result4.Checked = True
+                    Result1.Checked = False
+                    Result2.Checked = False
+                    Result3.Checked = False
+                    Result4.Checked = False
             End Select
             ' Values other than 1 or 2 leave the radios and location boxes as they are.
             Select Case .Check1

@@ -83,9 +83,11 @@ Public Class cldTypeB23
                     Result4.Checked = True
                 Case Else
                     ' Any stored value outside 1 to 4, including the 0 that Save writes when
-                    ' nothing is selected, shows as Result4, so reading then saving turns 0 into
-                    ' 4.
-                    Result4.Checked = True
+                    ' nothing is selected, shows no result chosen, so reading then saving keeps 0.
+                    Result1.Checked = False
+                    Result2.Checked = False
+                    Result3.Checked = False
+                    Result4.Checked = False
             End Select
 
             '場所
