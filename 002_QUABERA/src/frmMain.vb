@@ -188,6 +188,7 @@ Public Class frmMain
         objFrm.Path = CasePath
         objFrm.tgFrmList = FrmList
         objFrm.ShowDialog(Me)
+        objFrm.Dispose()
         '写真の備考・削除は入力画面を通らないので、閉じたら保存できるようにする
         Me.btnSave.Enabled = True
     End Sub
@@ -198,12 +199,14 @@ Public Class frmMain
         Call SaveScreens()
         Dim objFrm As New frmPrint(Data)
         objFrm.ShowDialog(Me)
+        objFrm.Dispose()
     End Sub
 
     '環境設定ボタンクリック時：閉じたら環境設定を読み直して物件一覧を作り直す
     Private Sub btnConfig_Click(sender As System.Object, e As System.EventArgs) Handles btnConfig.Click
         Dim objFrm As New frmConfig
         objFrm.ShowDialog(Me)
+        objFrm.Dispose()
         Call ShowCaseList()
     End Sub
 
