@@ -85,6 +85,11 @@ Public Class MainTests
         For Each field As String In {"Info", "A01", "A04_1", "A07", "A08", "A13", "B24", If(pType = InputType.A, "B02", "A02")}
             Assert.Equal(Xml(savedType.GetField(field).GetValue(written)), Xml(savedType.GetField(field).GetValue(saved)))
         Next
+        ' A result left unanswered (0) on a screen is saved as 0 again.
+        For Each field In savedType.GetFields().Where(Function(f) f.Name <> pSecond AndAlso f.FieldType.GetField("Result") IsNot Nothing)
+            Dim result As Reflection.FieldInfo = field.FieldType.GetField("Result")
+            Assert.Equal(result.GetValue(field.GetValue(written)), result.GetValue(field.GetValue(saved)))
+        Next
     End Sub
 
     <Fact>
