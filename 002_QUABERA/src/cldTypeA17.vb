@@ -30,8 +30,8 @@ Public Class cldTypeA17
             A17.Check1 = 1
         ElseIf True = Check1_2.Checked Then
             A17.Check1 = 2
-            A17.Check2_a = Check2_a.Text
-            A17.Check2_b = Check2_b.Text
+            A17.Check1_a = Check1_a.Text
+            A17.Check1_b = Check1_b.Text
         Else
             'No_sel'
         End If
@@ -89,8 +89,8 @@ Public Class cldTypeA17
                     Check1_1.Checked = True
                 Case 2
                     Check1_2.Checked = True
-                    Check2_a.Text = .Check2_a
-                    Check2_b.Text = .Check2_b
+                    Check1_a.Text = .Check1_a
+                    Check1_b.Text = .Check1_b
             End Select
 
             '作動時不良'
