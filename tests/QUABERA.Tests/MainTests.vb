@@ -114,6 +114,24 @@ Public Class MainTests
     End Sub
 
     <Fact>
+    Public Sub EachItemOfTypeASection16SavesItsOwnText()
+        Dim caseFolder As String = TestCases.WriteCase(TestCases.NewDataFolder(), TestCases.NewCase(InputType.A, "設備邸"))
+        Dim main As QUABERA.frmMain = OpenInMain("設備邸")
+        Try
+            Dim screen As Form = ShowSection(main, TypeA_Inspection17)
+            Find(Of RadioButton)(screen, "Check1_2").Checked = True
+            Find(Of TextBox)(screen, "Check1_a").Text = "台所"
+            Find(Of RadioButton)(screen, "Check2_2").Checked = True
+            Find(Of TextBox)(screen, "Check2_a").Text = "浴室"
+            Dialogs.Answer(Sub() Dialogs.Press(main, "btnSave_Click"))
+        Finally
+            main.Close()
+        End Try
+        Dim saved As QUABERA.Inspection = TestCases.ReadCase(caseFolder)
+        Assert.Equal({"台所", "浴室"}, {saved.A17.Check1_a, saved.A17.Check2_a})
+    End Sub
+
+    <Fact>
     Public Sub SettingsOpenFromTheMainWindowWhichThenListsTheNewFolder()
         Dim other As String = TestCases.NewDataFolder()
         TestCases.WriteCase(other, TestCases.NewCase(InputType.B, "別フォルダ邸"))
