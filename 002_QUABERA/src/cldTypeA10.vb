@@ -9,24 +9,22 @@ Public Class cldTypeA10
         Dim A10 As New A10
 
         '調査結果
-        Dim Use As Boolean = True
-        If Use = Result1.Checked Then
+        If Result1.Checked Then
             A10.Result = 1
-        ElseIf Use = Result2.Checked Then
+        ElseIf Result2.Checked Then
             A10.Result = 2
-        ElseIf Use = Result3.Checked Then
+        ElseIf Result3.Checked Then
             A10.Result = 3
-        ElseIf Use = Result4.Checked Then
+        ElseIf Result4.Checked Then
             A10.Result = 4
         Else
             A10.Result = 0
         End If
 
         'チェック項目１
-        Dim Use1 As Boolean = True
-        If Use1 = Check1_1.Checked Then
+        If Check1_1.Checked Then
             A10.Check1 = 1
-        ElseIf Use1 = Check1_2.Checked Then
+        ElseIf Check1_2.Checked Then
             A10.Check1 = 2
             ' Location texts are kept only with Check1_2 chosen; otherwise they are dropped on
             ' save.
@@ -37,10 +35,9 @@ Public Class cldTypeA10
         End If
 
         'チェック項目２
-        Dim Use2 As Boolean = True
-        If Use2 = Check2_1.Checked Then
+        If Check2_1.Checked Then
             A10.Check2 = 1
-        ElseIf Use2 = Check2_2.Checked Then
+        ElseIf Check2_2.Checked Then
             A10.Check2 = 2
             A10.Check2_a = Check2_a.Text
         Else

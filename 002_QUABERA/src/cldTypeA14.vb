@@ -21,21 +21,19 @@ Public Class cldTypeA14
         Dim dat As New A14
         ' Each radio group is compared against True in order, and the first checked button decides
         ' the code (1, 2, 3). A group with nothing checked saves 0.
-        Dim csel = True
 
-        If csel = Result1.Checked Then
+        If Result1.Checked Then
             dat.Result = 1
-        ElseIf csel = Result2.Checked Then
+        ElseIf Result2.Checked Then
             dat.Result = 2
-        ElseIf csel = Result3.Checked Then
+        ElseIf Result3.Checked Then
             dat.Result = 3
         Else
             dat.Result = 0
         End If
-        csel = True
-        If csel = Select1_1.Checked Then
+        If Select1_1.Checked Then
             dat.Check1 = 1
-        ElseIf csel = Select1_2.Checked Then
+        ElseIf Select1_2.Checked Then
             dat.Check1 = 2
         Else
             dat.Check1 = 0
@@ -50,12 +48,11 @@ Public Class cldTypeA14
         dat.Check3_u = Check3_u.Checked
         dat.Check3_e = Check3_e.Checked
         dat.Check3_o = Check3_o.Checked
-        csel = True
-        If csel = Check4_1.Checked Then
+        If Check4_1.Checked Then
             dat.Check4 = 1
-        ElseIf csel = Check4_2.Checked Then
+        ElseIf Check4_2.Checked Then
             dat.Check4 = 2
-        ElseIf csel = Check4_3.Checked Then
+        ElseIf Check4_3.Checked Then
             dat.Check4 = 3
         Else
             dat.Check4 = 0
@@ -74,12 +71,11 @@ Public Class cldTypeA14
         dat.Check6_u = Check6_u.Checked
         dat.Check6_e = Check6_e.Checked
 
-        csel = True
-        If csel = Check7_1.Checked Then
+        If Check7_1.Checked Then
             dat.Check7 = 1
-        ElseIf csel = Check7_2.Checked Then
+        ElseIf Check7_2.Checked Then
             dat.Check7 = 2
-        ElseIf csel = Check7_3.Checked Then
+        ElseIf Check7_3.Checked Then
             dat.Check7 = 3
         Else
             dat.Check7 = 0

@@ -21,16 +21,15 @@ Public Class cldTypeB07
     Public Overrides Sub Save(ByVal pData As Inspection)
 
         Dim Term As New B07
-        Dim W As Boolean = True
 
         ' 調査結果
-        If W = Result1.Checked Then
+        If Result1.Checked Then
             Term.Result = 1
-        ElseIf W = Result2.Checked Then
+        ElseIf Result2.Checked Then
             Term.Result = 2
-        ElseIf W = Result3.Checked Then
+        ElseIf Result3.Checked Then
             Term.Result = 3
-        ElseIf W = Result4.Checked Then
+        ElseIf Result4.Checked Then
             Term.Result = 4
         Else
             ' 0 means nothing was selected; Read has no case for 0 and leaves the buttons as they
@@ -39,10 +38,9 @@ Public Class cldTypeB07
         End If
 
         ' 有無(1)
-        W = True
-        If W = Check1_1.Checked Then
+        If Check1_1.Checked Then
             Term.Check1 = 1
-        ElseIf W = Check1_2.Checked Then
+        ElseIf Check1_2.Checked Then
             Term.Check1 = 2
             ' The location and depth are saved only when "有り" is chosen, so text typed under "無し"
             ' is dropped.
@@ -53,10 +51,9 @@ Public Class cldTypeB07
         End If
 
         ' 有無(2)
-        W = True
-        If W = Check2_1.Checked Then
+        If Check2_1.Checked Then
             Term.Check2 = 1
-        ElseIf W = Check2_2.Checked Then
+        ElseIf Check2_2.Checked Then
             Term.Check2 = 2
             Term.Check2_a = Check2_a.Text
             Term.Check2_b = Check2_b.Text

@@ -21,28 +21,24 @@ Public Class cldTypeB20
     Public Overrides sub Save(pData As Inspection)
         Dim b20 As New B20
         With b20
-            Dim miHan As Boolean
             ' Each radio group is stored as a code: the first checked button gives 1, 2 or 3 in
             ' on-screen order, and 0 means nothing was chosen.
-            miHan = True
-            If miHan = Result1.Checked Then
+            If Result1.Checked Then
                 .Result = 1
-            ElseIf miHan = Result2.Checked Then
+            ElseIf Result2.Checked Then
                 .Result = 2
-            ElseIf miHan = Result3.Checked Then
+            ElseIf Result3.Checked Then
                 .Result = 3
             Else
                 .Result = 0
             End If
 
 
-            Dim miHan01 as Boolean
-            miHan01 = True
             ' Check1 stores the confirmation method from the Select1 buttons, not from the Check1
             ' label.
-            If miHan01 = Select1_1.Checked Then
+            If Select1_1.Checked Then
                 .Check1 = 1
-            ElseIf miHan01 = Select1_2.checked Then
+            ElseIf Select1_2.checked Then
                 .Check1 = 2
             Else
                 .check1 = 0
@@ -60,13 +56,11 @@ Public Class cldTypeB20
             .Check3_e = Check3_e.Checked
             .Check3_o = Check3_o.Checked
 
-            Dim miHan04 as Boolean
-            miHan04 = True
-            If miHan04 = Check4_1.Checked Then
+            If Check4_1.Checked Then
                 .Check4 = 1
-            ElseIf miHan04 = Check4_2.Checked Then
+            ElseIf Check4_2.Checked Then
                 .Check4 = 2
-            ElseIf miHan04 = Check4_3.Checked Then
+            ElseIf Check4_3.Checked Then
                 .Check4 = 3
             Else
                 .Check4 = 0
@@ -87,13 +81,11 @@ Public Class cldTypeB20
             .Check6_u = Check6_u.Checked
             .Check6_e = Check6_e.Checked
 
-            Dim miHan07 as Boolean
-            miHan07 = True
-            If miHan07 = Check7_1.Checked Then
+            If Check7_1.Checked Then
                 .Check7 = 1
-            ElseIf miHan07 = Check7_2.Checked Then
+            ElseIf Check7_2.Checked Then
                 .Check7 = 2
-            ElseIf miHan07 = Check7_3.Checked Then
+            ElseIf Check7_3.Checked Then
                 .Check7 = 3
             Else
                 .Check7 = 0
