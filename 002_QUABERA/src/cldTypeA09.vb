@@ -12,8 +12,8 @@ Public Class cldTypeA09
     ''' here takes the A09 default.
     ''' </summary>
     Public Overrides Sub Save(ByVal pData As Inspection)
-        Dim mID As New A09
-        With mID
+        Dim dat As New A09
+        With dat
             ' Result codes follow the radio order: 1 有り, 2 無し, 3 調査できなかった, 4 対象部位なし, and 0 when
             ' none is checked.
             Select Case True
@@ -112,7 +112,7 @@ Public Class cldTypeA09
 
             .Bikou = Bikou.Text
         End With
-        pData.A09 = mID
+        pData.A09 = dat
     End Sub
 
     Public Overrides Sub Read(ByVal pData As Inspection)

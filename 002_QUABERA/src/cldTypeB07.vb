@@ -20,59 +20,59 @@ Public Class cldTypeB07
     ''' <remarks></remarks>
     Public Overrides Sub Save(ByVal pData As Inspection)
 
-        Dim Term As New B07
+        Dim data As New B07
 
         ' 調査結果
         If Result1.Checked Then
-            Term.Result = 1
+            data.Result = 1
         ElseIf Result2.Checked Then
-            Term.Result = 2
+            data.Result = 2
         ElseIf Result3.Checked Then
-            Term.Result = 3
+            data.Result = 3
         ElseIf Result4.Checked Then
-            Term.Result = 4
+            data.Result = 4
         Else
             ' 0 means nothing was selected; Read has no case for 0 and leaves the buttons as they
             ' are.
-            Term.Result = 0
+            data.Result = 0
         End If
 
         ' 有無(1)
         If Check1_1.Checked Then
-            Term.Check1 = 1
+            data.Check1 = 1
         ElseIf Check1_2.Checked Then
-            Term.Check1 = 2
+            data.Check1 = 2
             ' The location and depth are saved only when "有り" is chosen, so text typed under "無し"
             ' is dropped.
-            Term.Check1_a = Check1_a.Text
-            Term.Check1_b = Check1_b.Text
+            data.Check1_a = Check1_a.Text
+            data.Check1_b = Check1_b.Text
         Else
-            Term.Check1 = 0
+            data.Check1 = 0
         End If
 
         ' 有無(2)
         If Check2_1.Checked Then
-            Term.Check2 = 1
+            data.Check2 = 1
         ElseIf Check2_2.Checked Then
-            Term.Check2 = 2
-            Term.Check2_a = Check2_a.Text
-            Term.Check2_b = Check2_b.Text
+            data.Check2 = 2
+            data.Check2_a = Check2_a.Text
+            data.Check2_b = Check2_b.Text
         Else
-            Term.Check2 = 0
+            data.Check2 = 0
         End If
 
         ' 写真
         If pData.B07 IsNot Nothing Then
             ' Carry the photos over from the previous record, because the new record replaces
             ' pData.B07 whole and they would otherwise be lost.
-            Term.Photos = pData.B07.Photos
+            data.Photos = pData.B07.Photos
         End If
 
         ' 備考
-        Term.Bikou = Bikou.Text
+        data.Bikou = Bikou.Text
 
         ' セット
-        pData.B07 = Term
+        pData.B07 = data
 
     End Sub
 
