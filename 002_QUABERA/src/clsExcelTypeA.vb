@@ -176,7 +176,7 @@ Public Class clsExcelTypeA
 
 			' Set when any summary item below has Result 1, and it decides which Judgment box is
 			' ticked. It starts False, so a report without any Result 1 ticks Judgment_2.
-			Dim b1a05Found As Boolean = False
+			Dim bResult1Found As Boolean = False
 			Dim value1 As Date
 			Dim ValueStr = String.Empty
 			' Holds the combined result of A04_1 and A04_2, which share one summary row.
@@ -291,7 +291,7 @@ Public Class clsExcelTypeA
 					Me.Creator.Cell("**ResultA01_3").Str = "□"
 					' A Result 1 in any of A01–A13 sets the flag, with A04 counted through
 					' MixResult. A14 does not take part.
-					b1a05Found = True
+					bResult1Found = True
 				Case 2
 					Me.Creator.Cell("**ResultA01_1").Str = "□"
 					Me.Creator.Cell("**ResultA01_2").Str = "■"
@@ -314,7 +314,7 @@ Public Class clsExcelTypeA
 					Me.Creator.Cell("**ResultA02_1").Str = "■"
 					Me.Creator.Cell("**ResultA02_2").Str = "□"
 					Me.Creator.Cell("**ResultA02_3").Str = "□"
-					b1a05Found = True
+					bResult1Found = True
 				Case 2
 					Me.Creator.Cell("**ResultA02_1").Str = "□"
 					Me.Creator.Cell("**ResultA02_2").Str = "■"
@@ -335,7 +335,7 @@ Public Class clsExcelTypeA
 					Me.Creator.Cell("**ResultA03_1").Str = "■"
 					Me.Creator.Cell("**ResultA03_2").Str = "□"
 					Me.Creator.Cell("**ResultA03_3").Str = "□"
-					b1a05Found = True
+					bResult1Found = True
 				Case 2
 					Me.Creator.Cell("**ResultA03_1").Str = "□"
 					Me.Creator.Cell("**ResultA03_2").Str = "■"
@@ -370,7 +370,7 @@ Public Class clsExcelTypeA
 					Me.Creator.Cell("**ResultA04_1").Str = "■"
 					Me.Creator.Cell("**ResultA04_2").Str = "□"
 					Me.Creator.Cell("**ResultA04_3").Str = "□"
-					b1a05Found = True
+					bResult1Found = True
 				Case 2
 					Me.Creator.Cell("**ResultA04_1").Str = "□"
 					Me.Creator.Cell("**ResultA04_2").Str = "■"
@@ -391,7 +391,7 @@ Public Class clsExcelTypeA
 					Me.Creator.Cell("**ResultA05_1").Str = "■"
 					Me.Creator.Cell("**ResultA05_2").Str = "□"
 					Me.Creator.Cell("**ResultA05_3").Str = "□"
-					b1a05Found = True
+					bResult1Found = True
 				Case 2
 					Me.Creator.Cell("**ResultA05_1").Str = "□"
 					Me.Creator.Cell("**ResultA05_2").Str = "■"
@@ -412,7 +412,7 @@ Public Class clsExcelTypeA
 					Me.Creator.Cell("**ResultA06_1").Str = "■"
 					Me.Creator.Cell("**ResultA06_2").Str = "□"
 					Me.Creator.Cell("**ResultA06_3").Str = "□"
-					b1a05Found = True
+					bResult1Found = True
 				Case 2
 					Me.Creator.Cell("**ResultA06_1").Str = "□"
 					Me.Creator.Cell("**ResultA06_2").Str = "■"
@@ -433,7 +433,7 @@ Public Class clsExcelTypeA
 					Me.Creator.Cell("**ResultA07_1").Str = "■"
 					Me.Creator.Cell("**ResultA07_2").Str = "□"
 					Me.Creator.Cell("**ResultA07_3").Str = "□"
-					b1a05Found = True
+					bResult1Found = True
 				Case 2
 					Me.Creator.Cell("**ResultA07_1").Str = "□"
 					Me.Creator.Cell("**ResultA07_2").Str = "■"
@@ -456,7 +456,7 @@ Public Class clsExcelTypeA
 					Me.Creator.Cell("**ResultA09_1").Str = "■"
 					Me.Creator.Cell("**ResultA09_2").Str = "□"
 					Me.Creator.Cell("**ResultA09_3").Str = "□"
-					b1a05Found = True
+					bResult1Found = True
 				Case 2
 					Me.Creator.Cell("**ResultA09_1").Str = "□"
 					Me.Creator.Cell("**ResultA09_2").Str = "■"
@@ -478,7 +478,7 @@ Public Class clsExcelTypeA
 					Me.Creator.Cell("**ResultA08_1").Str = "■"
 					Me.Creator.Cell("**ResultA08_2").Str = "□"
 					Me.Creator.Cell("**ResultA08_3").Str = "□"
-					b1a05Found = True
+					bResult1Found = True
 				Case 2
 					Me.Creator.Cell("**ResultA08_1").Str = "□"
 					Me.Creator.Cell("**ResultA08_2").Str = "■"
@@ -499,7 +499,7 @@ Public Class clsExcelTypeA
 					Me.Creator.Cell("**ResultA10_1").Str = "■"
 					Me.Creator.Cell("**ResultA10_2").Str = "□"
 					Me.Creator.Cell("**ResultA10_3").Str = "□"
-					b1a05Found = True
+					bResult1Found = True
 				Case 2
 					Me.Creator.Cell("**ResultA10_1").Str = "□"
 					Me.Creator.Cell("**ResultA10_2").Str = "■"
@@ -520,7 +520,7 @@ Public Class clsExcelTypeA
 					Me.Creator.Cell("**ResultA11_1").Str = "■"
 					Me.Creator.Cell("**ResultA11_2").Str = "□"
 					Me.Creator.Cell("**ResultA11_3").Str = "□"
-					b1a05Found = True
+					bResult1Found = True
 				Case 2
 					Me.Creator.Cell("**ResultA11_1").Str = "□"
 					Me.Creator.Cell("**ResultA11_2").Str = "■"
@@ -541,7 +541,7 @@ Public Class clsExcelTypeA
 					Me.Creator.Cell("**ResultA12_1").Str = "■"
 					Me.Creator.Cell("**ResultA12_2").Str = "□"
 					Me.Creator.Cell("**ResultA12_3").Str = "□"
-					b1a05Found = True
+					bResult1Found = True
 				Case 2
 					Me.Creator.Cell("**ResultA12_1").Str = "□"
 					Me.Creator.Cell("**ResultA12_2").Str = "■"
@@ -562,7 +562,7 @@ Public Class clsExcelTypeA
 					Me.Creator.Cell("**ResultA13_1").Str = "■"
 					Me.Creator.Cell("**ResultA13_2").Str = "□"
 					Me.Creator.Cell("**ResultA13_3").Str = "□"
-					b1a05Found = True
+					bResult1Found = True
 				Case 2
 					Me.Creator.Cell("**ResultA13_1").Str = "□"
 					Me.Creator.Cell("**ResultA13_2").Str = "■"
@@ -580,10 +580,10 @@ Public Class clsExcelTypeA
 
 			' Judgment_1 is ticked when at least one item had Result 1, otherwise Judgment_2. A
 			' report with every item unset therefore ticks Judgment_2.
-			If b1a05Found = False Then
+			If bResult1Found = False Then
 				Me.Creator.Cell("**Judgment_1").Str = "□"
 				Me.Creator.Cell("**Judgment_2").Str = "■"
-			ElseIf b1a05Found Then
+			ElseIf bResult1Found Then
 				Me.Creator.Cell("**Judgment_1").Str = "■"
 				Me.Creator.Cell("**Judgment_2").Str = "□"
 			Else
@@ -734,7 +734,7 @@ Public Class clsExcelTypeA
 			' to one needs the same change in the other.
 			Me.Creator.SheetNo = Me.Creator.SheetNo2(Report.第2面.ToString)
 
-			Dim b1a05Found As Boolean = False
+			Dim bResult1Found As Boolean = False
 			Dim value1 As Date
 			Dim ValueStr = String.Empty
 			Dim MixResult As Integer = 0
@@ -832,7 +832,7 @@ Public Class clsExcelTypeA
 					Me.Creator.Cell("**ResultA01_1").Str = "■"
 					Me.Creator.Cell("**ResultA01_2").Str = "□"
 					Me.Creator.Cell("**ResultA01_3").Str = "□"
-					b1a05Found = True
+					bResult1Found = True
 				Case 2
 					Me.Creator.Cell("**ResultA01_1").Str = "□"
 					Me.Creator.Cell("**ResultA01_2").Str = "■"
@@ -853,7 +853,7 @@ Public Class clsExcelTypeA
 					Me.Creator.Cell("**ResultA02_1").Str = "■"
 					Me.Creator.Cell("**ResultA02_2").Str = "□"
 					Me.Creator.Cell("**ResultA02_3").Str = "□"
-					b1a05Found = True
+					bResult1Found = True
 				Case 2
 					Me.Creator.Cell("**ResultA02_1").Str = "□"
 					Me.Creator.Cell("**ResultA02_2").Str = "■"
@@ -874,7 +874,7 @@ Public Class clsExcelTypeA
 					Me.Creator.Cell("**ResultA03_1").Str = "■"
 					Me.Creator.Cell("**ResultA03_2").Str = "□"
 					Me.Creator.Cell("**ResultA03_3").Str = "□"
-					b1a05Found = True
+					bResult1Found = True
 				Case 2
 					Me.Creator.Cell("**ResultA03_1").Str = "□"
 					Me.Creator.Cell("**ResultA03_2").Str = "■"
@@ -906,7 +906,7 @@ Public Class clsExcelTypeA
 					Me.Creator.Cell("**ResultA04_1").Str = "■"
 					Me.Creator.Cell("**ResultA04_2").Str = "□"
 					Me.Creator.Cell("**ResultA04_3").Str = "□"
-					b1a05Found = True
+					bResult1Found = True
 				Case 2
 					Me.Creator.Cell("**ResultA04_1").Str = "□"
 					Me.Creator.Cell("**ResultA04_2").Str = "■"
@@ -927,7 +927,7 @@ Public Class clsExcelTypeA
 					Me.Creator.Cell("**ResultA05_1").Str = "■"
 					Me.Creator.Cell("**ResultA05_2").Str = "□"
 					Me.Creator.Cell("**ResultA05_3").Str = "□"
-					b1a05Found = True
+					bResult1Found = True
 				Case 2
 					Me.Creator.Cell("**ResultA05_1").Str = "□"
 					Me.Creator.Cell("**ResultA05_2").Str = "■"
@@ -948,7 +948,7 @@ Public Class clsExcelTypeA
 					Me.Creator.Cell("**ResultA06_1").Str = "■"
 					Me.Creator.Cell("**ResultA06_2").Str = "□"
 					Me.Creator.Cell("**ResultA06_3").Str = "□"
-					b1a05Found = True
+					bResult1Found = True
 				Case 2
 					Me.Creator.Cell("**ResultA06_1").Str = "□"
 					Me.Creator.Cell("**ResultA06_2").Str = "■"
@@ -969,7 +969,7 @@ Public Class clsExcelTypeA
 					Me.Creator.Cell("**ResultA07_1").Str = "■"
 					Me.Creator.Cell("**ResultA07_2").Str = "□"
 					Me.Creator.Cell("**ResultA07_3").Str = "□"
-					b1a05Found = True
+					bResult1Found = True
 				Case 2
 					Me.Creator.Cell("**ResultA07_1").Str = "□"
 					Me.Creator.Cell("**ResultA07_2").Str = "■"
@@ -990,7 +990,7 @@ Public Class clsExcelTypeA
 					Me.Creator.Cell("**ResultA09_1").Str = "■"
 					Me.Creator.Cell("**ResultA09_2").Str = "□"
 					Me.Creator.Cell("**ResultA09_3").Str = "□"
-					b1a05Found = True
+					bResult1Found = True
 				Case 2
 					Me.Creator.Cell("**ResultA09_1").Str = "□"
 					Me.Creator.Cell("**ResultA09_2").Str = "■"
@@ -1012,7 +1012,7 @@ Public Class clsExcelTypeA
 					Me.Creator.Cell("**ResultA08_1").Str = "■"
 					Me.Creator.Cell("**ResultA08_2").Str = "□"
 					Me.Creator.Cell("**ResultA08_3").Str = "□"
-					b1a05Found = True
+					bResult1Found = True
 				Case 2
 					Me.Creator.Cell("**ResultA08_1").Str = "□"
 					Me.Creator.Cell("**ResultA08_2").Str = "■"
@@ -1033,7 +1033,7 @@ Public Class clsExcelTypeA
 					Me.Creator.Cell("**ResultA10_1").Str = "■"
 					Me.Creator.Cell("**ResultA10_2").Str = "□"
 					Me.Creator.Cell("**ResultA10_3").Str = "□"
-					b1a05Found = True
+					bResult1Found = True
 				Case 2
 					Me.Creator.Cell("**ResultA10_1").Str = "□"
 					Me.Creator.Cell("**ResultA10_2").Str = "■"
@@ -1054,7 +1054,7 @@ Public Class clsExcelTypeA
 					Me.Creator.Cell("**ResultA11_1").Str = "■"
 					Me.Creator.Cell("**ResultA11_2").Str = "□"
 					Me.Creator.Cell("**ResultA11_3").Str = "□"
-					b1a05Found = True
+					bResult1Found = True
 				Case 2
 					Me.Creator.Cell("**ResultA11_1").Str = "□"
 					Me.Creator.Cell("**ResultA11_2").Str = "■"
@@ -1075,7 +1075,7 @@ Public Class clsExcelTypeA
 					Me.Creator.Cell("**ResultA12_1").Str = "■"
 					Me.Creator.Cell("**ResultA12_2").Str = "□"
 					Me.Creator.Cell("**ResultA12_3").Str = "□"
-					b1a05Found = True
+					bResult1Found = True
 				Case 2
 					Me.Creator.Cell("**ResultA12_1").Str = "□"
 					Me.Creator.Cell("**ResultA12_2").Str = "■"
@@ -1096,7 +1096,7 @@ Public Class clsExcelTypeA
 					Me.Creator.Cell("**ResultA13_1").Str = "■"
 					Me.Creator.Cell("**ResultA13_2").Str = "□"
 					Me.Creator.Cell("**ResultA13_3").Str = "□"
-					b1a05Found = True
+					bResult1Found = True
 				Case 2
 					Me.Creator.Cell("**ResultA13_1").Str = "□"
 					Me.Creator.Cell("**ResultA13_2").Str = "■"
@@ -1113,10 +1113,10 @@ Public Class clsExcelTypeA
 			End Select
 
 			' Same judgment rule as 重要事項説明用: any Result 1 ticks Judgment_1, otherwise Judgment_2.
-			If b1a05Found = False Then
+			If bResult1Found = False Then
 				Me.Creator.Cell("**Judgment_1").Str = "□"
 				Me.Creator.Cell("**Judgment_2").Str = "■"
-			ElseIf b1a05Found = True Then
+			ElseIf bResult1Found = True Then
 				Me.Creator.Cell("**Judgment_1").Str = "■"
 				Me.Creator.Cell("**Judgment_2").Str = "□"
 			Else
@@ -3622,7 +3622,7 @@ Public Class clsExcelTypeA
 							' for Result 1, 2, 3 and 4. Values outside 1–4 tick nothing, and 基本情報
 							' is stored as 0 for that reason. The key is always present because
 							' both dictionaries are filled together.
-							Select Case CheckedPictures(entry.Key.ToString)
+							Select Case CheckedPictures(entry.Key)
 								Case 1
 									Creator.Pos(18, lytop).Value = "■"
 								Case 2
