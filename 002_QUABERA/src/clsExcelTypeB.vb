@@ -773,7 +773,7 @@ Public Class clsExcelTypeB
         Dim ret As Boolean = False
         Dim tWork As DateTime
         Dim iBUcheck As Boolean = False
-        Dim buDUCKName As String = String.Empty
+        Dim buDocName As String = String.Empty
 
         Try
             Me.Creator.SheetNo = Me.Creator.SheetNo2(Report.第2面.ToString)
@@ -1359,7 +1359,7 @@ Public Class clsExcelTypeB
                     Me.Creator.Cell("**ResultB20_3").Str = "□"
             End Select
             '書面選択
-            buDUCKName = String.Empty
+            buDocName = String.Empty
 
             ' The document list depends on the B20.Check1 branch. 1 lists the documents from the
             ' Check2 flags and 2 lists those from the Check5 flags. Any other value leaves the
@@ -1369,23 +1369,23 @@ Public Class clsExcelTypeB
                     ' The separator is tested against the text built so far, so " / " only goes
                     ' between names. For example, Check2_a and Check2_i both True give "確認済証 /
                     ' 検査済証", and Check2_i alone gives "検査済証".
-                    buDUCKName &= IIf(Me.Data.B20.Check2_a = True, IIf(buDUCKName = String.Empty, "", " / ") & "確認済証", "")
-                    buDUCKName &= IIf(Me.Data.B20.Check2_i = True, IIf(buDUCKName = String.Empty, "", " / ") & "検査済証", "")
-                    buDUCKName &= IIf(Me.Data.B20.Check2_u = True, IIf(buDUCKName = String.Empty, "", " / ") & "確認台帳記載事項照明", "")
-                    buDUCKName &= IIf(Me.Data.B20.Check2_e = True, IIf(buDUCKName = String.Empty, "", " / ") & "新築時の建設住宅性能評価書", "")
-                    buDUCKName &= IIf(Me.Data.B20.Check2_o = True, IIf(buDUCKName = String.Empty, "", " / ") & "（新築）住宅瑕疵担保責任保険の付保証明書", "")
+                    buDocName &= IIf(Me.Data.B20.Check2_a = True, IIf(buDocName = String.Empty, "", " / ") & "確認済証", "")
+                    buDocName &= IIf(Me.Data.B20.Check2_i = True, IIf(buDocName = String.Empty, "", " / ") & "検査済証", "")
+                    buDocName &= IIf(Me.Data.B20.Check2_u = True, IIf(buDocName = String.Empty, "", " / ") & "確認台帳記載事項照明", "")
+                    buDocName &= IIf(Me.Data.B20.Check2_e = True, IIf(buDocName = String.Empty, "", " / ") & "新築時の建設住宅性能評価書", "")
+                    buDocName &= IIf(Me.Data.B20.Check2_o = True, IIf(buDocName = String.Empty, "", " / ") & "（新築）住宅瑕疵担保責任保険の付保証明書", "")
                 Case 2
-                    buDUCKName &= IIf(Me.Data.B20.Check5_a = True, IIf(buDUCKName = String.Empty, "", " / ") & "既存住宅に係る建設住宅性能評価書（耐震等級1以上のもの）", "")
-                    buDUCKName &= IIf(Me.Data.B20.Check5_i = True, IIf(buDUCKName = String.Empty, "", " / ") & "既存住宅売買瑕疵保険の付保証明書", "")
-                    buDUCKName &= IIf(Me.Data.B20.Check5_u = True, IIf(buDUCKName = String.Empty, "", " / ") & "耐震基準適合証明書", "")
-                    buDUCKName &= IIf(Me.Data.B20.Check5_e = True, IIf(buDUCKName = String.Empty, "", " / ") & "住宅耐震改修証明書", "")
-                    buDUCKName &= IIf(Me.Data.B20.Check5_o = True, IIf(buDUCKName = String.Empty, "", " / ") & "耐震診断の結果報告書", "")
-                    buDUCKName &= IIf(Me.Data.B20.Check5_ka = True, IIf(buDUCKName = String.Empty, "", " / ") & "固定資産税減額証明書", "")
-                    buDUCKName &= IIf(Me.Data.B20.Check5_ki = True, IIf(buDUCKName = String.Empty, "", " / ") & "構造計算書", "")
-                    buDUCKName &= IIf(Me.Data.B20.Check5_ke = True, IIf(buDUCKName = String.Empty, "", " / ") & "構造確認書", "")
+                    buDocName &= IIf(Me.Data.B20.Check5_a = True, IIf(buDocName = String.Empty, "", " / ") & "既存住宅に係る建設住宅性能評価書（耐震等級1以上のもの）", "")
+                    buDocName &= IIf(Me.Data.B20.Check5_i = True, IIf(buDocName = String.Empty, "", " / ") & "既存住宅売買瑕疵保険の付保証明書", "")
+                    buDocName &= IIf(Me.Data.B20.Check5_u = True, IIf(buDocName = String.Empty, "", " / ") & "耐震基準適合証明書", "")
+                    buDocName &= IIf(Me.Data.B20.Check5_e = True, IIf(buDocName = String.Empty, "", " / ") & "住宅耐震改修証明書", "")
+                    buDocName &= IIf(Me.Data.B20.Check5_o = True, IIf(buDocName = String.Empty, "", " / ") & "耐震診断の結果報告書", "")
+                    buDocName &= IIf(Me.Data.B20.Check5_ka = True, IIf(buDocName = String.Empty, "", " / ") & "固定資産税減額証明書", "")
+                    buDocName &= IIf(Me.Data.B20.Check5_ki = True, IIf(buDocName = String.Empty, "", " / ") & "構造計算書", "")
+                    buDocName &= IIf(Me.Data.B20.Check5_ke = True, IIf(buDocName = String.Empty, "", " / ") & "構造確認書", "")
             End Select
             ' The list is written even when empty, which blanks any template text in DocumentName.
-            Me.Creator.Cell("**DocumentName").Str = buDUCKName
+            Me.Creator.Cell("**DocumentName").Str = buDocName
 
 
             ret = True
@@ -3261,10 +3261,9 @@ Public Class clsExcelTypeB
         ' The template sheet is looked up by name, so its index is only used as the source for
         ' copying and as the anchor after which copies are inserted.
         Dim copySheetNo As Integer = Me.Creator.SheetNo2(Report.写真シート.ToString)
-        Dim findWork As Integer = 0
-        ' The value 2 here is the number of photos per printed sheet. The paging test below
-        ' depends on it.
-        Dim currentSheetNo As Integer = 2
+        Dim photoCount As Integer = 0
+        ' The paging test below depends on this value.
+        Dim photosPerSheet As Integer = 2
         Dim startRow As Integer = 1
         Dim spacingRow As Integer = 58
         Dim endRow As Integer = startRow + spacingRow
@@ -3395,13 +3394,12 @@ Public Class clsExcelTypeB
                 ' each sheet.
                 For Each kvp As KeyValuePair(Of String, List(Of Photo)) In photosArray
                     For Each item As Photo In kvp.Value
-                        findWork = findWork + 1
-                        ' Two photos share one printed sheet. currentSheetNo is used here as the
-                        ' number of photos per sheet, not as a sheet index. Odd counts (1, 3, 5,
-                        ' ...) open a new copy and use the upper block; even counts use the lower
+                        photoCount = photoCount + 1
+                        ' Two photos share one printed sheet. Odd counts (1, 3, 5, ...) open a new
+                        ' copy and use the upper block; even counts use the lower
                         ' block of the same copy. For example, photo 1 goes to 写真シート1 at row 1,
                         ' photo 2 to 写真シート1 at row 29, and photo 3 to 写真シート2 at row 1.
-                        If findWork Mod currentSheetNo = 1 Then
+                        If photoCount Mod photosPerSheet = 1 Then
                             newPage += 1
                             ' Each copy is inserted right after the previous one and named 写真シート
                             ' plus a running number that starts at 1. That number is newPage minus
@@ -3423,7 +3421,7 @@ Public Class clsExcelTypeB
                         ' The running photo number counts across all items in loop order. It is
                         ' not reset per item, so it also fixes which sheet and half each photo
                         ' lands on.
-                        Me.Creator.Pos(36, setRow + 2).Value = findWork
+                        Me.Creator.Pos(36, setRow + 2).Value = photoCount
                         Dim imgsrc As Bitmap
                         ' These labels must match the keys added above character for character,
                         ' including the full-width digits, brackets and spaces. A label with no
@@ -3499,7 +3497,7 @@ Public Class clsExcelTypeB
                         '     4 指摘事項なし 劣化状況なし
                         '     5 要再調査
 
-                        Select Case judgArray(kvp.Key.ToString)
+                        Select Case judgArray(kvp.Key)
                             ' The result comes from the item as a whole (judgArray), not from the
                             ' photo, so every photo of one item shows the same box. Values 1 to 4
                             ' map to columns 18, 21, 24 and 32 on the block's first row. 0, which
