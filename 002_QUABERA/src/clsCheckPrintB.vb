@@ -234,87 +234,87 @@ Public Class clsCheckPrintB
     ''' nothing records which sheets are already gone.
     ''' </summary>
     Public Sub DeleteSheets()
-        Dim strExcelSheet As Integer
+        Dim sno As Integer
 
         If m重要事項説明用 = False Then
             ' The index is looked up by name just before each delete rather than once up front.
             ' Each deletion can shift the positions of the sheets after it, so an index taken
             ' earlier could point at a different sheet.
-            strExcelSheet = Creator.SheetNo2("重要事項説明用")
-            Creator.DeleteSheet(strExcelSheet, 1)
+            sno = Creator.SheetNo2("重要事項説明用")
+            Creator.DeleteSheet(sno, 1)
         End If
 
         If m第1面 = False Then
-            strExcelSheet = Creator.SheetNo2("第1面")
-            Creator.DeleteSheet(strExcelSheet, 1)
+            sno = Creator.SheetNo2("第1面")
+            Creator.DeleteSheet(sno, 1)
         End If
         If m第2面 = False Then
-            strExcelSheet = Creator.SheetNo2("第2面")
-            Creator.DeleteSheet(strExcelSheet, 1)
+            sno = Creator.SheetNo2("第2面")
+            Creator.DeleteSheet(sno, 1)
         End If
         If m第3面 = False Then
-            strExcelSheet = Creator.SheetNo2("第3面")
-            Creator.DeleteSheet(strExcelSheet, 1)
+            sno = Creator.SheetNo2("第3面")
+            Creator.DeleteSheet(sno, 1)
         End If
         If m第4面 = False Then
-            strExcelSheet = Creator.SheetNo2("第4面")
-            Creator.DeleteSheet(strExcelSheet, 1)
+            sno = Creator.SheetNo2("第4面")
+            Creator.DeleteSheet(sno, 1)
         End If
         If m第5面 = False Then
-            strExcelSheet = Creator.SheetNo2("第5面")
-            Creator.DeleteSheet(strExcelSheet, 1)
+            sno = Creator.SheetNo2("第5面")
+            Creator.DeleteSheet(sno, 1)
         End If
         If m第6面 = False Then
-            strExcelSheet = Creator.SheetNo2("第6面")
-            Creator.DeleteSheet(strExcelSheet, 1)
+            sno = Creator.SheetNo2("第6面")
+            Creator.DeleteSheet(sno, 1)
         End If
         If m第7面 = False Then
-            strExcelSheet = Creator.SheetNo2("第7面")
-            Creator.DeleteSheet(strExcelSheet, 1)
+            sno = Creator.SheetNo2("第7面")
+            Creator.DeleteSheet(sno, 1)
         End If
         If m第8面 = False Then
-            strExcelSheet = Creator.SheetNo2("第8面")
-            Creator.DeleteSheet(strExcelSheet, 1)
+            sno = Creator.SheetNo2("第8面")
+            Creator.DeleteSheet(sno, 1)
         End If
         If m第9面 = False Then
-            strExcelSheet = Creator.SheetNo2("第9面")
-            Creator.DeleteSheet(strExcelSheet, 1)
+            sno = Creator.SheetNo2("第9面")
+            Creator.DeleteSheet(sno, 1)
         End If
         If m第10面 = False Then
-            strExcelSheet = Creator.SheetNo2("第10面")
-            Creator.DeleteSheet(strExcelSheet, 1)
+            sno = Creator.SheetNo2("第10面")
+            Creator.DeleteSheet(sno, 1)
         End If
         If m第11面 = False Then
-            strExcelSheet = Creator.SheetNo2("第11面")
-            Creator.DeleteSheet(strExcelSheet, 1)
+            sno = Creator.SheetNo2("第11面")
+            Creator.DeleteSheet(sno, 1)
         End If
         If m第12面 = False Then
-            strExcelSheet = Creator.SheetNo2("第12面")
-            Creator.DeleteSheet(strExcelSheet, 1)
+            sno = Creator.SheetNo2("第12面")
+            Creator.DeleteSheet(sno, 1)
         End If
         If m第13面 = False Then
-            strExcelSheet = Creator.SheetNo2("第13面")
-            Creator.DeleteSheet(strExcelSheet, 1)
+            sno = Creator.SheetNo2("第13面")
+            Creator.DeleteSheet(sno, 1)
         End If
         If m第14面 = False Then
-            strExcelSheet = Creator.SheetNo2("第14面")
-            Creator.DeleteSheet(strExcelSheet, 1)
+            sno = Creator.SheetNo2("第14面")
+            Creator.DeleteSheet(sno, 1)
         End If
         If m第15面 = False Then
-            strExcelSheet = Creator.SheetNo2("第15面")
-            Creator.DeleteSheet(strExcelSheet, 1)
+            sno = Creator.SheetNo2("第15面")
+            Creator.DeleteSheet(sno, 1)
         End If
         If m第16面 = False Then
-            strExcelSheet = Creator.SheetNo2("第16面")
-            Creator.DeleteSheet(strExcelSheet, 1)
+            sno = Creator.SheetNo2("第16面")
+            Creator.DeleteSheet(sno, 1)
         End If
         If m写真シート表紙 = False Then
-            strExcelSheet = Creator.SheetNo2("写真シート表紙")
-            Creator.DeleteSheet(strExcelSheet, 1)
+            sno = Creator.SheetNo2("写真シート表紙")
+            Creator.DeleteSheet(sno, 1)
         End If
         If m写真シート = False Then
-            strExcelSheet = Creator.SheetNo2("写真シート")
-            Creator.DeleteSheet(strExcelSheet, 1)
+            sno = Creator.SheetNo2("写真シート")
+            Creator.DeleteSheet(sno, 1)
         End If
     End Sub
 End Class
