@@ -54,9 +54,9 @@ Public Class FileSystemInfo
         _attributes = CType(find_data.dwFileAttributes, FileAttributes)
         ' The high word moves into the upper 32 bits. For example, high 1 and low 0 give
         ' 4294967296 ticks. The times are kept as UTC, as the setters store them.
-        _creation_time = DateTime.FromFileTimeUtc(CType((CLng(find_data.ftCreationTime.dwHighDateTime) << 32) + find_data.ftCreationTime.dwLowDateTime, Long))
-        _last_access_time = DateTime.FromFileTimeUtc(CType((CLng(find_data.ftLastAccessTime.dwHighDateTime) << 32) + find_data.ftLastAccessTime.dwLowDateTime, Long))
-        _last_write_time = DateTime.FromFileTimeUtc(CType((CLng(find_data.ftLastWriteTime.dwHighDateTime) << 32) + find_data.ftLastWriteTime.dwLowDateTime, Long))
+        _creation_time = DateTime.FromFileTimeUtc((CLng(find_data.ftCreationTime.dwHighDateTime) << 32) + find_data.ftCreationTime.dwLowDateTime)
+        _last_access_time = DateTime.FromFileTimeUtc((CLng(find_data.ftLastAccessTime.dwHighDateTime) << 32) + find_data.ftLastAccessTime.dwLowDateTime)
+        _last_write_time = DateTime.FromFileTimeUtc((CLng(find_data.ftLastWriteTime.dwHighDateTime) << 32) + find_data.ftLastWriteTime.dwLowDateTime)
         ' Size is split in two words: nFileSizeHigh 1 and nFileSizeLow 16 give 4294967312 bytes.
         _length = (CType(find_data.nFileSizeHigh, Long) << 32) Or find_data.nFileSizeLow
         OriginalPath = System.IO.Path.Combine(path_name, find_data.cFileName)
@@ -76,9 +76,9 @@ Public Class FileSystemInfo
         If FentaToGetStatus(FullPath, find_data) = True Then
             _read_flag = True
             _attributes = CType(find_data.dwFileAttributes, FileAttributes)
-            _creation_time = DateTime.FromFileTimeUtc(CType((CLng(find_data.ftCreationTime.dwHighDateTime) << 32) + find_data.ftCreationTime.dwLowDateTime, Long))
-            _last_access_time = DateTime.FromFileTimeUtc(CType((CLng(find_data.ftLastAccessTime.dwHighDateTime) << 32) + find_data.ftLastAccessTime.dwLowDateTime, Long))
-            _last_write_time = DateTime.FromFileTimeUtc(CType((CLng(find_data.ftLastWriteTime.dwHighDateTime) << 32) + find_data.ftLastWriteTime.dwLowDateTime, Long))
+            _creation_time = DateTime.FromFileTimeUtc((CLng(find_data.ftCreationTime.dwHighDateTime) << 32) + find_data.ftCreationTime.dwLowDateTime)
+            _last_access_time = DateTime.FromFileTimeUtc((CLng(find_data.ftLastAccessTime.dwHighDateTime) << 32) + find_data.ftLastAccessTime.dwLowDateTime)
+            _last_write_time = DateTime.FromFileTimeUtc((CLng(find_data.ftLastWriteTime.dwHighDateTime) << 32) + find_data.ftLastWriteTime.dwLowDateTime)
             _length = (CLng(find_data.nFileSizeHigh) << 32) Or find_data.nFileSizeLow
         End If
 
