@@ -55,7 +55,6 @@ namespace QUABERA
 		public static void Main()
 		{
 
-			Process proc;
 			string exePath;
 			// IntPtr.Size is 4 in a 32-bit process and 8 in a 64-bit one, so the build started
 			// matches the bitness this launcher itself runs in, not the OS; any other size falls
@@ -80,7 +79,7 @@ namespace QUABERA
 			// The path is built from Environment.CurrentDirectory, so a shortcut whose working
 			// folder differs from the install folder reports the program as not installed.
 			if (File.Exists(exePath))
-				proc = Process.Start(exePath);
+				Process.Start(exePath);
 			else
 			{
 				MessageBox.Show("[PM_HIP]は正しくインストールされていないため、起動できません。", "PM_HIP", MessageBoxButtons.OK, MessageBoxIcon.Information);
@@ -126,20 +125,20 @@ namespace QUABERA
 		private static Version LoadVersion()
 		{
 			Version lVersion = new Version("0.0.0.0");
-			bool buf = true;
+			bool firstLine = true;
 
 			// The file is read from the folder the download wrote to, so CurrentDir must be set
 			// first, as IsUpdate does.
-			StreamReader sr = new StreamReader(CurrentDir + "\\" + "info.txt", Encoding.Default);
+			StreamReader sr = new StreamReader(CurrentDir + "\\" + INFO_TXT_NAME, Encoding.Default);
 			while (sr.Peek() >= 0)
 			{
 				string st = sr.ReadLine();
-				if (buf)
+				if (firstLine)
 				{
 					// Only the first line is parsed as a version; a blank or malformed first line
 					// throws here, and an empty file returns 0.0.0.0.
 					lVersion = new Version(st);
-					buf = false;
+					firstLine = false;
 				}
 				else
 				{
@@ -158,13 +157,13 @@ namespace QUABERA
 		/// <returns>ファイルのバージョン。取れなかった場合は0.0.0.0</returns>
 		private static Version getFileVersion(string pPath)
 		{
-			Version LSysVer = new Version("0.0.0.0");
+			Version version = new Version("0.0.0.0");
 			if (File.Exists(pPath))
 			{
 				FileVersionInfo iVerInfo = FileVersionInfo.GetVersionInfo(pPath);
-				LSysVer = new Version(iVerInfo.FileVersion);
+				version = new Version(iVerInfo.FileVersion);
 			}
-			return LSysVer;
+			return version;
 		}
 	}
 }
