@@ -1,6 +1,7 @@
 using System;
 using System.Collections.Generic;
 using System.IO;
+using System.Linq;
 using System.Reflection;
 using System.Threading;
 using System.Windows.Forms;
@@ -20,7 +21,7 @@ namespace QUABERA.Launcher.Tests
 			var timer = new System.Windows.Forms.Timer { Interval = 50 };
 			timer.Tick += (s, e) =>
 			{
-				foreach (Form f in new List<Form>(Application.OpenForms.Cast()))
+				foreach (Form f in Application.OpenForms.Cast<Form>().ToList())
 				{
 					if (f.GetType().Name != "MessageBoxForm") continue;
 					texts.Add((string)f.GetType().GetField("msgbox_text", BindingFlags.NonPublic | BindingFlags.Instance).GetValue(f));
@@ -61,14 +62,6 @@ namespace QUABERA.Launcher.Tests
 			var deadline = DateTime.Now.AddSeconds(20);
 			while (!File.Exists(Path.Combine(dir, "started")) && DateTime.Now < deadline) Thread.Sleep(100);
 			Assert.True(File.Exists(Path.Combine(dir, "started")));
-		}
-	}
-
-	static class FormsExtensions
-	{
-		public static IEnumerable<Form> Cast(this FormCollection forms)
-		{
-			foreach (Form f in forms) yield return f;
 		}
 	}
 }

@@ -11,7 +11,7 @@ Public Class ConfigTests
     End Function
 
     Private Shared Function Check(ByVal pForm As Form, ByVal pName As String) As Boolean
-        Return CType(Ctl(pForm, pName), RadioButton).Checked
+        Return MainTests.Find(Of RadioButton)(pForm, pName).Checked
     End Function
 
     Private Shared Function OpenConfig() As QUABERA.frmConfig
@@ -27,10 +27,10 @@ Public Class ConfigTests
         Dim frm As QUABERA.frmConfig = OpenConfig()
         Ctl(frm, "txtOfficeName").Text = "QUABERA設計事務所"
         Ctl(frm, "txtEngineerName").Text = "検査 太郎"
-        CType(Ctl(frm, "rdoInitialTrue"), RadioButton).Checked = True
-        CType(Ctl(frm, "rdoEngineerType3"), RadioButton).Checked = True
-        CType(Ctl(frm, "rdoEngineerRegistType2"), RadioButton).Checked = True
-        Dim grid As DataGridView = CType(Ctl(frm, "dgvDevice"), DataGridView)
+        MainTests.Find(Of RadioButton)(frm, "rdoInitialTrue").Checked = True
+        MainTests.Find(Of RadioButton)(frm, "rdoEngineerType3").Checked = True
+        MainTests.Find(Of RadioButton)(frm, "rdoEngineerRegistType2").Checked = True
+        Dim grid As DataGridView = MainTests.Find(Of DataGridView)(frm, "dgvDevice")
         grid.Rows.Clear()
         grid.Rows.Add("端末A")
         grid.Rows.Add("  ")
@@ -48,7 +48,7 @@ Public Class ConfigTests
         Assert.Equal({"端末A"}, cfg.DeviceList.Select(Function(d) d.Name))
 
         frm = OpenConfig()
-        grid = CType(Ctl(frm, "dgvDevice"), DataGridView)
+        grid = MainTests.Find(Of DataGridView)(frm, "dgvDevice")
         Dim shown = New Object() {Ctl(frm, "txtSaveFolder").Text, Ctl(frm, "txtOfficeName").Text,
                                   Ctl(frm, "txtEngineerName").Text, Check(frm, "rdoInitialTrue"),
                                   Ctl(frm, "InitialPanel").Enabled, Check(frm, "rdoEngineerType3"),
@@ -81,12 +81,12 @@ Public Class ConfigTests
         Environment.SetEnvironmentVariable("ComSpec", Path.GetFullPath(Path.Combine(Application.StartupPath, "..", "..", "stubs", "adb", "adb.sh")))
         Environment.SetEnvironmentVariable("ADB_DEVICE_DIR", pDevice)
         Dim frm As QUABERA.frmConfig = OpenConfig()
-        Dim btn As Control = Ctl(frm, "btnUpLoadModule")
+        Dim btn As Button = MainTests.Find(Of Button)(frm, "btnUpLoadModule")
         Assert.Equal("調査用端末", btn.Parent.Text)
-        CType(Ctl(frm, "TabControl1"), TabControl).SelectedTab = CType(btn.Parent, TabPage)
+        MainTests.Find(Of TabControl)(frm, "TabControl1").SelectedTab = CType(btn.Parent, TabPage)
         Dim opened As Form = Nothing
         Dim texts As List(Of String) = Dialogs.Answer(
-            Sub() CType(btn, Button).PerformClick(), Nothing,
+            Sub() btn.PerformClick(), Nothing,
             Sub(f)
                 opened = f
                 f.BeginInvoke(New Action(
@@ -118,7 +118,7 @@ Public Class ConfigTests
         Dim texts As List(Of String) = Upload(device, "btnCheckConnect_Click", "btnInstall_Click")
 
         Assert.Equal({"検出成功" & vbCrLf & vbCrLf & "インストールを実行できます。", "正常終了"}, texts)
-        Assert.Equal(File.ReadAllBytes(Path.Combine(Application.StartupPath, "Plugins", "digitalkoson.apk")),
+        Assert.Equal(File.ReadAllBytes(Path.Combine(Application.StartupPath, QUABERA.clsConst.PULGINS_DIR, "digitalkoson.apk")),
                      File.ReadAllBytes(Path.Combine(device, "digitalkoson.apk")))
     End Sub
 

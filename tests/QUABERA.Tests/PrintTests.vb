@@ -99,7 +99,7 @@ Public Class PrintTests
                                 ByVal ParamArray pSheets() As String) As List(Of String)
         Using form As New QUABERA.frmPrint(pData)
             form.Show()
-            Dim tree As TreeView = CType(form.Controls.Find("tvSelectReport", True)(0), TreeView)
+            Dim tree As TreeView = MainTests.Find(Of TreeView)(form, "tvSelectReport")
             For Each name As String In pSheets
                 Dim nodes As IEnumerable(Of TreeNode) = tree.Nodes.Cast(Of TreeNode)()
                 nodes.Concat(nodes.SelectMany(Function(n) n.Nodes.Cast(Of TreeNode)())).First(Function(n) n.Text = name).Checked = True
@@ -133,7 +133,7 @@ Public Class PrintTests
     ''' The template cell that holds pMarker on the sheet of that name.
     ''' </summary>
     Private Shared Function MarkerCell(ByVal pTemplate As String, ByVal pSheet As String, ByVal pMarker As String) As ICell
-        Using book As XSSFWorkbook = Open(Path.Combine(Application.StartupPath, "Template", pTemplate & ".xlsx"))
+        Using book As XSSFWorkbook = Open(Path.Combine(Application.StartupPath, QUABERA.clsExcel.TEMPLATE_DIR, pTemplate & ".xlsx"))
             Return (From r As IRow In book.GetSheet(pSheet), c As ICell In r
                     Where c.CellType = CellType.String AndAlso c.StringCellValue = pMarker Select c).First()
         End Using
