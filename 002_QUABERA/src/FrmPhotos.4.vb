@@ -15,9 +15,8 @@ Partial Public Class FrmPhotos
         ' by row. If no row qualifies, ResetValue receives that untouched Photo.
         Dim value As New Photo
 
-        ' Column positions are fixed: 0 is the tick, 6 the condition, 7 to 10 east, west, south
-        ' and north, and 11 to 14 Check_1 to Check_4. Reordering or inserting grid columns shifts
-        ' every index used here.
+        ' Cells are read by eCol, which follows the grid's column order: Check_1 to Check_4 are
+        ' columns 11 to 14.
         For Each r As DataGridViewRow In GrdvPhoto.Rows
             ' Hidden rows are left out even when ticked, so the summary covers only rows that are
             ' on screen.
@@ -25,18 +24,18 @@ Partial Public Class FrmPhotos
 
             ' Only the exact text "✓" counts as ticked. A cell holding Nothing compares unequal,
             ' so that row is skipped.
-            If r.Cells(0).Value = "✓" Then
+            If r.Cells(eCol.選択).Value = "✓" Then
                 ' Condition is merged for every ticked row, whatever the report type or part.
-                value.CheckState = SelectMax(value.CheckState, r.Cells(6).Value)
+                value.CheckState = SelectMax(value.CheckState, r.Cells(eCol.CheckState).Value)
 
                 ' With Or, a direction set by any row stays set. For example, one row with east
                 ' ticked and another with north ticked give east and north both True. Or does not
                 ' short-circuit, so CBool runs on every ticked row even once the flag is True. A
                 ' Nothing cell reads as False, while DBNull or non-Boolean text makes CBool throw.
-                value.Check_e = value.Check_e Or CBool(r.Cells(7).Value)
-                value.Check_w = value.Check_w Or CBool(r.Cells(8).Value)
-                value.Check_s = value.Check_s Or CBool(r.Cells(9).Value)
-                value.Check_n = value.Check_n Or CBool(r.Cells(10).Value)
+                value.Check_e = value.Check_e Or CBool(r.Cells(eCol.Check_e).Value)
+                value.Check_w = value.Check_w Or CBool(r.Cells(eCol.Check_w).Value)
+                value.Check_s = value.Check_s Or CBool(r.Cells(eCol.Check_s).Value)
+                value.Check_n = value.Check_n Or CBool(r.Cells(eCol.Check_n).Value)
                 ' Report types other than A and B merge only condition and directions, so Check_1
                 ' to Check_4 keep their starting values.
                 Select Case _Type
@@ -57,25 +56,25 @@ Partial Public Class FrmPhotos
                                 ' untouched for that row.
                                 Select Case Insp
                                     Case 1
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
-                                        value.Check_2 = SelectMax(value.Check_2, r.Cells(12).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
+                                        value.Check_2 = SelectMax(value.Check_2, r.Cells(eCol.Check_2).Value)
                                     Case 2
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
-                                        value.Check_2 = SelectMax(value.Check_2, r.Cells(12).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
+                                        value.Check_2 = SelectMax(value.Check_2, r.Cells(eCol.Check_2).Value)
                                     Case 3
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
-                                        value.Check_2 = SelectMax(value.Check_2, r.Cells(12).Value)
-                                        value.Check_3 = SelectMax(value.Check_3, r.Cells(13).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
+                                        value.Check_2 = SelectMax(value.Check_2, r.Cells(eCol.Check_2).Value)
+                                        value.Check_3 = SelectMax(value.Check_3, r.Cells(eCol.Check_3).Value)
                                     Case 4
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
                                     Case 5
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
                                 End Select
                             Case "【 ２ 】 床(構造)"
                                 Select Case Insp
                                     Case 1
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
-                                        value.Check_2 = UnionString(value.Check_2, r.Cells(12).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
+                                        value.Check_2 = UnionString(value.Check_2, r.Cells(eCol.Check_2).Value)
                                     Case 2
                                         ' Unlike the other items, Check_2 and Check_1 go into a
                                         ' single call together with columns 12 and 11, and nothing
@@ -83,37 +82,37 @@ Partial Public Class FrmPhotos
                                         ' if that overload takes them ByRef, in which case VB
                                         ' writes the properties back after the call. The argument
                                         ' order decides which column pairs with which field.
-                                        SelectMax(value.Check_2, value.Check_1, r.Cells(12).Value, r.Cells(11).Value)
+                                        SelectMax(value.Check_2, value.Check_1, r.Cells(eCol.Check_2).Value, r.Cells(eCol.Check_1).Value)
                                 End Select
                             Case "【 ３ 】 柱及び梁(構造)"
                                 Select Case Insp
                                     Case 1
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
-                                        value.Check_2 = UnionString(value.Check_2, r.Cells(12).Value)
-                                        value.Check_3 = UnionString(value.Check_3, r.Cells(13).Value)
-                                        value.Check_4 = UnionString(value.Check_4, r.Cells(14).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
+                                        value.Check_2 = UnionString(value.Check_2, r.Cells(eCol.Check_2).Value)
+                                        value.Check_3 = UnionString(value.Check_3, r.Cells(eCol.Check_3).Value)
+                                        value.Check_4 = UnionString(value.Check_4, r.Cells(eCol.Check_4).Value)
                                     Case 2
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
-                                        value.Check_2 = UnionString(value.Check_2, r.Cells(12).Value)
-                                        value.Check_3 = UnionString(value.Check_3, r.Cells(13).Value)
-                                        value.Check_4 = UnionString(value.Check_4, r.Cells(14).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
+                                        value.Check_2 = UnionString(value.Check_2, r.Cells(eCol.Check_2).Value)
+                                        value.Check_3 = UnionString(value.Check_3, r.Cells(eCol.Check_3).Value)
+                                        value.Check_4 = UnionString(value.Check_4, r.Cells(eCol.Check_4).Value)
                                 End Select
                             Case "【 ４ 】 外壁１(構造)"
                                 Select Case Insp
                                     Case 1
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
-                                        value.Check_2 = SelectMax(value.Check_2, r.Cells(12).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
+                                        value.Check_2 = SelectMax(value.Check_2, r.Cells(eCol.Check_2).Value)
                                     Case 2
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
-                                        value.Check_2 = SelectMax(value.Check_2, r.Cells(12).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
+                                        value.Check_2 = SelectMax(value.Check_2, r.Cells(eCol.Check_2).Value)
                                     Case 3
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
-                                        value.Check_2 = SelectMax(value.Check_2, r.Cells(12).Value)
-                                        value.Check_3 = SelectMax(value.Check_3, r.Cells(13).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
+                                        value.Check_2 = SelectMax(value.Check_2, r.Cells(eCol.Check_2).Value)
+                                        value.Check_3 = SelectMax(value.Check_3, r.Cells(eCol.Check_3).Value)
                                     Case 4
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
                                     Case 5
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
                                 End Select
                             ' Both outer-wall labels carry 【 ４ 】, so only the text after the
                             ' number tells them apart. Their rules for items 3 and 4 differ: here
@@ -121,53 +120,53 @@ Partial Public Class FrmPhotos
                             Case "【 ４ 】 外壁２(構造)"
                                 Select Case Insp
                                     Case 1
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
-                                        value.Check_2 = SelectMax(value.Check_2, r.Cells(12).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
+                                        value.Check_2 = SelectMax(value.Check_2, r.Cells(eCol.Check_2).Value)
                                     Case 2
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
-                                        value.Check_2 = SelectMax(value.Check_2, r.Cells(12).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
+                                        value.Check_2 = SelectMax(value.Check_2, r.Cells(eCol.Check_2).Value)
                                     Case 3
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
                                     Case 4
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
-                                        value.Check_2 = SelectMax(value.Check_2, r.Cells(12).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
+                                        value.Check_2 = SelectMax(value.Check_2, r.Cells(eCol.Check_2).Value)
                                     Case 5
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
                                 End Select
                             Case "【 ５ 】 バルコニー(及び共用廊下)(構造)"
                                 Select Case Insp
                                     Case 1
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
-                                        value.Check_2 = UnionString(value.Check_2, r.Cells(12).Value)
-                                        value.Check_3 = UnionString(value.Check_3, r.Cells(13).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
+                                        value.Check_2 = UnionString(value.Check_2, r.Cells(eCol.Check_2).Value)
+                                        value.Check_3 = UnionString(value.Check_3, r.Cells(eCol.Check_3).Value)
                                 End Select
                             Case "【 ６ 】 内壁(構造)"
                                 Select Case Insp
                                     Case 1
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
-                                        value.Check_2 = SelectMax(value.Check_2, r.Cells(12).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
+                                        value.Check_2 = SelectMax(value.Check_2, r.Cells(eCol.Check_2).Value)
                                     Case 2
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
-                                        value.Check_2 = SelectMax(value.Check_2, r.Cells(12).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
+                                        value.Check_2 = SelectMax(value.Check_2, r.Cells(eCol.Check_2).Value)
                                     Case 3
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
-                                        value.Check_2 = SelectMax(value.Check_2, r.Cells(12).Value)
-                                        value.Check_3 = SelectMax(value.Check_3, r.Cells(13).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
+                                        value.Check_2 = SelectMax(value.Check_2, r.Cells(eCol.Check_2).Value)
+                                        value.Check_3 = SelectMax(value.Check_3, r.Cells(eCol.Check_3).Value)
                                     Case 4
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
                                     Case 5
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
                                 End Select
                             Case "【 ７ 】 天井(構造)"
                                 Select Case Insp
                                     Case 1
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
-                                        value.Check_2 = SelectMax(value.Check_2, r.Cells(12).Value)
-                                        value.Check_3 = SelectMax(value.Check_3, r.Cells(13).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
+                                        value.Check_2 = SelectMax(value.Check_2, r.Cells(eCol.Check_2).Value)
+                                        value.Check_3 = SelectMax(value.Check_3, r.Cells(eCol.Check_3).Value)
                                     Case 2
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
                                     Case 3
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
                                 End Select
                             ' Every listed item of this part merges the same two columns the same
                             ' way. An item number outside 1 to 8 merges nothing into the Check_
@@ -175,102 +174,102 @@ Partial Public Class FrmPhotos
                             Case "【 ８ 】 コンクリート圧縮強度(構造)"
                                 Select Case Insp
                                     Case 1
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
-                                        value.Check_2 = UnionString(value.Check_2, r.Cells(12).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
+                                        value.Check_2 = UnionString(value.Check_2, r.Cells(eCol.Check_2).Value)
                                     Case 2
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
-                                        value.Check_2 = UnionString(value.Check_2, r.Cells(12).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
+                                        value.Check_2 = UnionString(value.Check_2, r.Cells(eCol.Check_2).Value)
                                     Case 3
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
-                                        value.Check_2 = UnionString(value.Check_2, r.Cells(12).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
+                                        value.Check_2 = UnionString(value.Check_2, r.Cells(eCol.Check_2).Value)
                                     Case 4
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
-                                        value.Check_2 = UnionString(value.Check_2, r.Cells(12).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
+                                        value.Check_2 = UnionString(value.Check_2, r.Cells(eCol.Check_2).Value)
                                     Case 5
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
-                                        value.Check_2 = UnionString(value.Check_2, r.Cells(12).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
+                                        value.Check_2 = UnionString(value.Check_2, r.Cells(eCol.Check_2).Value)
                                     Case 6
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
-                                        value.Check_2 = UnionString(value.Check_2, r.Cells(12).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
+                                        value.Check_2 = UnionString(value.Check_2, r.Cells(eCol.Check_2).Value)
                                     Case 7
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
-                                        value.Check_2 = UnionString(value.Check_2, r.Cells(12).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
+                                        value.Check_2 = UnionString(value.Check_2, r.Cells(eCol.Check_2).Value)
                                     Case 8
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
-                                        value.Check_2 = UnionString(value.Check_2, r.Cells(12).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
+                                        value.Check_2 = UnionString(value.Check_2, r.Cells(eCol.Check_2).Value)
                                 End Select
                             Case "【 ９ 】 鉄筋探査(構造)"
                                 Select Case Insp
                                     Case 1
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
-                                        value.Check_2 = UnionString(value.Check_2, r.Cells(12).Value)
-                                        value.Check_3 = UnionString(value.Check_3, r.Cells(13).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
+                                        value.Check_2 = UnionString(value.Check_2, r.Cells(eCol.Check_2).Value)
+                                        value.Check_3 = UnionString(value.Check_3, r.Cells(eCol.Check_3).Value)
                                     Case 2
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
-                                        value.Check_2 = UnionString(value.Check_2, r.Cells(12).Value)
-                                        value.Check_3 = UnionString(value.Check_3, r.Cells(13).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
+                                        value.Check_2 = UnionString(value.Check_2, r.Cells(eCol.Check_2).Value)
+                                        value.Check_3 = UnionString(value.Check_3, r.Cells(eCol.Check_3).Value)
                                     Case 3
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
-                                        value.Check_2 = UnionString(value.Check_2, r.Cells(12).Value)
-                                        value.Check_3 = UnionString(value.Check_3, r.Cells(13).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
+                                        value.Check_2 = UnionString(value.Check_2, r.Cells(eCol.Check_2).Value)
+                                        value.Check_3 = UnionString(value.Check_3, r.Cells(eCol.Check_3).Value)
                                     Case 4
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
-                                        value.Check_2 = UnionString(value.Check_2, r.Cells(12).Value)
-                                        value.Check_3 = UnionString(value.Check_3, r.Cells(13).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
+                                        value.Check_2 = UnionString(value.Check_2, r.Cells(eCol.Check_2).Value)
+                                        value.Check_3 = UnionString(value.Check_3, r.Cells(eCol.Check_3).Value)
                                     Case 5
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
-                                        value.Check_2 = UnionString(value.Check_2, r.Cells(12).Value)
-                                        value.Check_3 = UnionString(value.Check_3, r.Cells(13).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
+                                        value.Check_2 = UnionString(value.Check_2, r.Cells(eCol.Check_2).Value)
+                                        value.Check_3 = UnionString(value.Check_3, r.Cells(eCol.Check_3).Value)
                                     Case 6
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
-                                        value.Check_2 = UnionString(value.Check_2, r.Cells(12).Value)
-                                        value.Check_3 = UnionString(value.Check_3, r.Cells(13).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
+                                        value.Check_2 = UnionString(value.Check_2, r.Cells(eCol.Check_2).Value)
+                                        value.Check_3 = UnionString(value.Check_3, r.Cells(eCol.Check_3).Value)
                                 End Select
                             Case "【１０】 外壁(雨水)"
                                 Select Case Insp
                                     Case 1
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
-                                        value.Check_2 = UnionString(value.Check_2, r.Cells(12).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
+                                        value.Check_2 = UnionString(value.Check_2, r.Cells(eCol.Check_2).Value)
                                     Case 2
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
                                 End Select
                             Case "【１１】 内壁(雨水)"
                                 Select Case Insp
                                     Case 1
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
                                 End Select
                             Case "【１２】 天井(雨水)"
                                 Select Case Insp
                                     Case 1
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
                                 End Select
                             Case "【１３】 屋根(雨水)"
                                 Select Case Insp
                                     Case 1
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
                                 End Select
                             Case "【１５】 オプション設備配管【給水・給湯管】【排水管】【換気ダクト】"
                                 Select Case Insp
                                     Case 1
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
                                     Case 2
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
                                     Case 3
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
                                     Case 4
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
                                     Case 5
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
                                 End Select
                             Case "【１６】 オプション給排水設備・電気設備・ガス設備"
                                 Select Case Insp
                                     Case 1
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
-                                        value.Check_2 = UnionString(value.Check_2, r.Cells(12).Value)
-                                        value.Check_3 = UnionString(value.Check_3, r.Cells(13).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
+                                        value.Check_2 = UnionString(value.Check_2, r.Cells(eCol.Check_2).Value)
+                                        value.Check_3 = UnionString(value.Check_3, r.Cells(eCol.Check_3).Value)
                                     Case 2
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
-                                        value.Check_2 = UnionString(value.Check_2, r.Cells(12).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
+                                        value.Check_2 = UnionString(value.Check_2, r.Cells(eCol.Check_2).Value)
                                 End Select
                         End Select
 
@@ -282,12 +281,12 @@ Partial Public Class FrmPhotos
                             Case "【 １ 】 基礎(構造)"
                                 Select Case Insp
                                     Case 1
-                                        value.Check_1 = SelectMax(value.Check_1, r.Cells(11).Value)
+                                        value.Check_1 = SelectMax(value.Check_1, r.Cells(eCol.Check_1).Value)
                                     Case 2
-                                        value.Check_1 = SelectMax(value.Check_1, r.Cells(11).Value)
+                                        value.Check_1 = SelectMax(value.Check_1, r.Cells(eCol.Check_1).Value)
                                     Case 3
-                                        value.Check_1 = SelectMax(value.Check_1, r.Cells(11).Value)
-                                        value.Check_2 = SelectMax(value.Check_2, r.Cells(12).Value)
+                                        value.Check_1 = SelectMax(value.Check_1, r.Cells(eCol.Check_1).Value)
+                                        value.Check_2 = SelectMax(value.Check_2, r.Cells(eCol.Check_2).Value)
                                     ' Items 4 and 5 are listed but merge nothing, so their rows
                                     ' affect only condition and directions.
                                     Case 4
@@ -296,101 +295,101 @@ Partial Public Class FrmPhotos
                             Case "【 ２ 】 土台・床組(構造)"
                                 Select Case Insp
                                     Case 1
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
-                                        value.Check_2 = SelectMax(value.Check_2, r.Cells(12).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
+                                        value.Check_2 = SelectMax(value.Check_2, r.Cells(eCol.Check_2).Value)
                                 End Select
                             Case "【 ３ 】 床(構造)"
                                 Select Case Insp
                                     Case 1
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
-                                        value.Check_2 = SelectMax(value.Check_2, r.Cells(12).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
+                                        value.Check_2 = SelectMax(value.Check_2, r.Cells(eCol.Check_2).Value)
                                     Case 2
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
                                     Case 3
                                         ' This is the same paired call as item 2 of the floor part
                                         ' under type A. Check_2 and Check_1 change only through
                                         ' the overload's parameters, not through assignment.
-                                        SelectMax(value.Check_2, value.Check_1, r.Cells(12).Value, r.Cells(11).Value)
+                                        SelectMax(value.Check_2, value.Check_1, r.Cells(eCol.Check_2).Value, r.Cells(eCol.Check_1).Value)
                                 End Select
                             Case "【 ４ 】 柱及び梁(構造)"
                                 Select Case Insp
                                     Case 1
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
-                                        value.Check_2 = SelectMax(value.Check_2, r.Cells(12).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
+                                        value.Check_2 = SelectMax(value.Check_2, r.Cells(eCol.Check_2).Value)
                                     Case 2
                                         ' This is the same paired call again; the argument order
                                         ' pairs column 12 with Check_2 and column 11 with Check_1.
-                                        SelectMax(value.Check_2, value.Check_1, r.Cells(12).Value, r.Cells(11).Value)
+                                        SelectMax(value.Check_2, value.Check_1, r.Cells(eCol.Check_2).Value, r.Cells(eCol.Check_1).Value)
                                     Case 3
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
-                                        value.Check_2 = SelectMax(value.Check_2, r.Cells(12).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
+                                        value.Check_2 = SelectMax(value.Check_2, r.Cells(eCol.Check_2).Value)
                                     Case 4
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
                                 End Select
                             Case "【 ５ 】 外壁及び軒裏(構造)"
                                 Select Case Insp
                                     Case 1
-                                        value.Check_1 = SelectMax(value.Check_1, r.Cells(11).Value)
+                                        value.Check_1 = SelectMax(value.Check_1, r.Cells(eCol.Check_1).Value)
                                     Case 2
-                                        value.Check_1 = SelectMax(value.Check_1, r.Cells(11).Value)
+                                        value.Check_1 = SelectMax(value.Check_1, r.Cells(eCol.Check_1).Value)
                                     ' Items 3, 5 and 6 are listed with no merge, so they add only
                                     ' condition and directions.
                                     Case 3
                                     Case 4
-                                        value.Check_1 = SelectMax(value.Check_1, r.Cells(11).Value)
+                                        value.Check_1 = SelectMax(value.Check_1, r.Cells(eCol.Check_1).Value)
                                     Case 5
                                     Case 6
                                 End Select
                             Case "【 ６ 】 バルコニー(構造)"
                                 Select Case Insp
                                     Case 1
-                                        value.Check_1 = SelectMax(value.Check_1, r.Cells(11).Value)
+                                        value.Check_1 = SelectMax(value.Check_1, r.Cells(eCol.Check_1).Value)
                                 End Select
                             Case "【 ７ 】 内壁(構造)"
                                 Select Case Insp
                                     Case 1
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
-                                        value.Check_2 = SelectMax(value.Check_2, r.Cells(12).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
+                                        value.Check_2 = SelectMax(value.Check_2, r.Cells(eCol.Check_2).Value)
                                     Case 2
                                         ' This is the same paired call, with no assignment from
                                         ' the result.
-                                        SelectMax(value.Check_2, value.Check_1, r.Cells(12).Value, r.Cells(11).Value)
+                                        SelectMax(value.Check_2, value.Check_1, r.Cells(eCol.Check_2).Value, r.Cells(eCol.Check_1).Value)
                                 End Select
                             Case "【 ８ 】 天井(構造)"
                                 Select Case Insp
                                     Case 1
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
                                 End Select
                             Case "【 ９ 】 小屋組(下屋部分を含む)(構造)"
                                 Select Case Insp
                                     Case 1
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
-                                        value.Check_2 = SelectMax(value.Check_2, r.Cells(12).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
+                                        value.Check_2 = SelectMax(value.Check_2, r.Cells(eCol.Check_2).Value)
                                 End Select
                             Case "【１０】 蟻害(構造)"
                                 Select Case Insp
                                     Case 1
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
                                 End Select
                             Case "【１２】 鉄筋探査(構造)"
                                 Select Case Insp
                                     Case 1
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
-                                        value.Check_2 = SelectMax(value.Check_2, r.Cells(12).Value)
-                                        value.Check_3 = UnionString(value.Check_3, r.Cells(13).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
+                                        value.Check_2 = SelectMax(value.Check_2, r.Cells(eCol.Check_2).Value)
+                                        value.Check_3 = UnionString(value.Check_3, r.Cells(eCol.Check_3).Value)
                                     Case 2
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
-                                        value.Check_2 = SelectMax(value.Check_2, r.Cells(12).Value)
-                                        value.Check_3 = UnionString(value.Check_3, r.Cells(13).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
+                                        value.Check_2 = SelectMax(value.Check_2, r.Cells(eCol.Check_2).Value)
+                                        value.Check_3 = UnionString(value.Check_3, r.Cells(eCol.Check_3).Value)
                                 End Select
                             Case "【１３】 コンクリート圧縮強度(構造)"
                                 Select Case Insp
                                     Case 1
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
-                                        value.Check_2 = SelectMax(value.Check_2, r.Cells(12).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
+                                        value.Check_2 = SelectMax(value.Check_2, r.Cells(eCol.Check_2).Value)
                                     Case 2
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
-                                        value.Check_2 = SelectMax(value.Check_2, r.Cells(12).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
+                                        value.Check_2 = SelectMax(value.Check_2, r.Cells(eCol.Check_2).Value)
                                 End Select
                             ' None of the listed items here merge Check_ fields, so rows under
                             ' this part contribute only condition and directions. The same holds
@@ -412,17 +411,17 @@ Partial Public Class FrmPhotos
                             Case "【１７】 内壁(雨水)"
                                 Select Case Insp
                                     Case 1
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
                                 End Select
                             Case "【１８】 天井(雨水)"
                                 Select Case Insp
                                     Case 1
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
                                 End Select
                             Case "【１９】 小屋組(雨水)"
                                 Select Case Insp
                                     Case 1
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
                                 End Select
                             Case "【２０】 屋根(雨水)"
                                 Select Case Insp
@@ -432,32 +431,32 @@ Partial Public Class FrmPhotos
                             Case "【２２】 オプション設備配管【給水・給湯管】【排水管】【換気ダクト】"
                                 Select Case Insp
                                     Case 1
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
                                     Case 2
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
                                     Case 3
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
                                     Case 4
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
                                     Case 5
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
                                 End Select
                             Case "【２３】 オプション給排水設備・電気設備・ガス設備"
                                 Select Case Insp
                                     Case 1
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
-                                        value.Check_2 = UnionString(value.Check_2, r.Cells(12).Value)
-                                        value.Check_3 = UnionString(value.Check_3, r.Cells(13).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
+                                        value.Check_2 = UnionString(value.Check_2, r.Cells(eCol.Check_2).Value)
+                                        value.Check_3 = UnionString(value.Check_3, r.Cells(eCol.Check_3).Value)
                                     Case 2
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
-                                        value.Check_2 = UnionString(value.Check_2, r.Cells(12).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
+                                        value.Check_2 = UnionString(value.Check_2, r.Cells(eCol.Check_2).Value)
                                 End Select
                             ' The labels are all distinct, so placing this part after 【２３】 does
                             ' not change which case runs.
                             Case "【１１】 腐朽等(構造)"
                                 Select Case Insp
                                     Case 1
-                                        value.Check_1 = UnionString(value.Check_1, r.Cells(11).Value)
+                                        value.Check_1 = UnionString(value.Check_1, r.Cells(eCol.Check_1).Value)
                                 End Select
                         End Select
 
