@@ -101,7 +101,7 @@ Partial Public Class FrmPhotos
         Dim SelectBui As String = cmbSelBui.Items(cmbSelBui.SelectedIndex).ToString
         Bui = SelectBui
         Me.CreateSelInsp()
-        Me.CreatePhotoList(CStr(SelectBui), CType(Me.Insp, Integer))
+        Me.CreatePhotoList(SelectBui, CType(Me.Insp, Integer))
     End Sub
 
     Private Sub cmbSelInsp_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbSelInsp.SelectedIndexChanged
@@ -110,7 +110,7 @@ Partial Public Class FrmPhotos
         ' The combo index is the category code: 0 shows every photo, and n shows photos whose
         ' Check equals n.
         Insp = cmbSelInsp.SelectedIndex
-        Me.CreatePhotoList(CStr(SelectBui), CType(Me.Insp, Integer))
+        Me.CreatePhotoList(SelectBui, CType(Me.Insp, Integer))
 
     End Sub
 

@@ -26,18 +26,18 @@ Partial Public Class FrmPhotos
         CheckState
         Check_e    '東
         Check_w    '西
-        Check_s    '北
-        Check_n    '南
-        Check_1    '工事・生産物履歴
-        Check_2    '施工パノラマ
-        Check_3    '示方(路線)図
-        Check_4    '案内図
-        Check_5    '横断面図・縦断面図
+        Check_s    '南
+        Check_n    '北
+        Check_1
+        Check_2
+        Check_3
+        Check_4
+        Check_5
         NaiGai     '黒板単位　内側か外側か
     End Enum
 #End Region
 
-#Region "　unionValue()"
+#Region "　UnionString()"
     ''' <summary>
     ''' 文字列を , で連結する
     ''' </summary>
@@ -86,7 +86,6 @@ Partial Public Class FrmPhotos
     ''' larger, so on a tie the added text wins.
     ''' </summary>
     Private Sub SelectMax(ByRef pBaseVal As String, ByRef pBaseTxt As String, ByVal pAddVal As String, ByVal pAddTxt As String)
-        Dim result As String = "0"
         Dim dBase As Double
         Dim dAdd As Double
 
@@ -99,7 +98,6 @@ Partial Public Class FrmPhotos
 
         If dBase > dAdd Then
             pBaseVal = dBase.ToString
-            pBaseTxt = pBaseTxt
         Else
             pBaseVal = dAdd.ToString
             pBaseTxt = pAddTxt

@@ -27,9 +27,9 @@ Partial Public Class FrmPhotos
     Private _Type As clsConst.InputType
 
     Private _Data As Inspection         '画面に渡された物件データ
-    Private _Bui As String              '指定部位CD
+    Private _Bui As String              '指定部位名
     Private _Insp As String             '指定点検CD
-    Private _path As String             'ini file name
+    Private _path As String             '物件フォルダ（写真の場所）
     ''' <summary>
     ''' Created with the form, so it is empty, not Nothing, before any form is added. Dictionary.Add
     ''' with a key already present throws.
