@@ -107,7 +107,7 @@ Public Class FrmUpLoadModule
 
     End Sub
 
-    Private Sub FrmUpLoadDevice_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
+    Private Sub FrmUpLoadModule_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
 
     End Sub
 
@@ -149,11 +149,11 @@ Public Class FrmUpLoadModule
         ' Row 0 of the adb devices output is the header line, which itself contains "devices", so
         ' the scan starts at row 1. A row counts as connected when it holds "device"; unauthorized
         ' or offline rows do not.
-        Dim aryFiles() As String = results.Split(vbCr)
+        Dim aryLines() As String = results.Split(vbCr)
 
-        If aryFiles.Length > 1 Then
-            For i As Integer = 1 To aryFiles.Length - 1
-                If aryFiles(i).IndexOf("device") >= 0 Then
+        If aryLines.Length > 1 Then
+            For i As Integer = 1 To aryLines.Length - 1
+                If aryLines(i).IndexOf("device") >= 0 Then
                     ConnectCheck = CONNECT.ONLINE
                     Exit For
                 End If

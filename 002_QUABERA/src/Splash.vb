@@ -14,7 +14,7 @@ Public Class Splash
     ''' The designer texts are placeholders. Every label is replaced here from the assembly that
     ''' contains this form.
     ''' </summary>
-    Private Sub ExcelFormat_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Splash_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         '会社名を取得する。
         Dim oAttributeCpn As AssemblyCompanyAttribute = Attribute.GetCustomAttribute( _

@@ -17,7 +17,7 @@ Public Class frmProcessing
         fOwner = pOwner
     End Sub
 
-    Private Sub frmLoading_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmProcessing_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         '親画面をセンターにする設定
         Me.StartPosition = FormStartPosition.CenterParent
         Me.Location = New Point(fOwner.Location.X + (fOwner.Width - Me.Width) / 2, _
