@@ -568,7 +568,6 @@ Public Class frmPrint
 
         Dim psi As System.Diagnostics.ProcessStartInfo
         Dim p As System.Diagnostics.Process
-        Dim errSJis As System.Collections.ArrayList
 
         Dim sumatraPath As String
         Try
@@ -616,7 +615,6 @@ Public Class frmPrint
 
                     psi = New System.Diagnostics.ProcessStartInfo
                     p = New System.Diagnostics.Process
-                    errSJis = New ArrayList
 
                     ' The viewer is expected in a Plugins folder next to the application
                     ' executable.
