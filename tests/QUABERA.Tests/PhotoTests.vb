@@ -20,8 +20,9 @@ Public Class PhotoTests
     ''' and the case folder.
     ''' </summary>
     Private Shared Function WithPhotos(ByVal pTest As Action(Of QUABERA.FrmPhotos), ByRef pCaseFolder As String, Optional ByVal pData As QUABERA.Inspection = Nothing, Optional ByVal pLabel As String = TypeA_Inspection02) As QUABERA.frmMain
-        Dim data As QUABERA.Inspection = If(pData, TestCases.NewCase(InputType.A, "写真邸"))
-        If pData Is Nothing Then
+        Dim data As QUABERA.Inspection = pData
+        If data Is Nothing Then
+            data = TestCases.NewCase(InputType.A, "写真邸")
             data.A02.Photos(1).Check = 2
             data.A02.Photos(2).CheckState = "2"
         End If
