@@ -1327,8 +1327,6 @@ Public Class clsExcelTypeA
 			Me.Creator.Cell("**A01_Check1_3").Str = "□"
 			Me.Creator.Cell("**A01_Check1_4").Str = "□"
 
-			' Only values 1–3 tick a box here. The fourth box stays □ for any value, whereas 第7面
-			' ticks its fourth box for A04_1.
 			Select Case Me.Data.A01.Check1
 				Case 1
 					Me.Creator.Cell("**A01_Check1_1").Str = "■"
@@ -1336,6 +1334,8 @@ Public Class clsExcelTypeA
 					Me.Creator.Cell("**A01_Check1_2").Str = "■"
 				Case 3
 					Me.Creator.Cell("**A01_Check1_3").Str = "■"
+				Case 4
+					Me.Creator.Cell("**A01_Check1_4").Str = "■"
 			End Select
 
 			Me.Creator.Cell("**A01_Check2_1").Str = "□"

@@ -2774,6 +2774,8 @@ Public Class clsExcelTypeB
                     Me.Creator.Cell("**B17_Check1_1").Str = "■"
                 Case 2
                     Me.Creator.Cell("**B17_Check1_2").Str = "■"
+                Case 3
+                    Me.Creator.Cell("**B17_Check1_3").Str = "■"
             End Select
             Me.Creator.Cell("**B17_Check2_1").Str = "□"
             Me.Creator.Cell("**B17_Check2_2").Str = "□"

@@ -19,14 +19,15 @@ Public Class PrintTests
         Dim folder As String = NewDataFolder()
         Dim data As QUABERA.Inspection = NewCase(InputType.A, "物件A-" & Guid.NewGuid().ToString("N").Substring(0, 8))
         data.A02.Photos(1).SelPict = True
+        data.A01.Check1 = 4
         WriteCase(folder, data)
         Dim target As String = Path.Combine(folder, "report.xlsx")
 
-        Dim texts As List(Of String) = Run(data, "btnExcel_Click", target, "重要事項説明用", "第6面", "写真シート")
+        Dim texts As List(Of String) = Run(data, "btnExcel_Click", target, "重要事項説明用", "第5面", "第6面", "写真シート")
 
         Assert.Equal({"出力しました。"}, texts)
         Using book As XSSFWorkbook = Open(target)
-            Assert.Equal({"重要事項説明用", "第6面", "写真シート1"}, SheetNames(book))
+            Assert.Equal({"重要事項説明用", "第5面", "第6面", "写真シート1"}, SheetNames(book))
             Dim sheet As ISheet = book.GetSheet("重要事項説明用")
             Assert.Equal(data.Info.TatemonoName, MarkerValue(sheet, "TypeA", "**TatemonoName"))
             Assert.Equal("■", MarkerValue(sheet, "TypeA", "**ResultA02_1"))
@@ -36,6 +37,7 @@ Public Class PrintTests
             Assert.Equal(2, CType(sheet.CreateDrawingPatriarch(), XSSFDrawing).GetShapes().OfType(Of XSSFSimpleShape)() _
                             .Count(Function(s) CType(s.GetAnchor(), XSSFClientAnchor).Row1 = row))
             Assert.Equal("居間", MarkerValue(book.GetSheet("第6面"), "TypeA", "**A02_Check1_a1"))
+            Assert.Equal("■", MarkerValue(book.GetSheet("第5面"), "TypeA", "**A01_Check1_4"))
             Assert.DoesNotContain(AllTexts(book), Function(t) t.StartsWith("**"))
             ' The selected photo (2 of A02) on the upper half of the first page.
             Dim page As ISheet = book.GetSheet("写真シート1")
@@ -53,18 +55,20 @@ Public Class PrintTests
     Public Sub PreviewButtonWritesThePdfOfATypeBCase()
         Dim folder As String = NewDataFolder()
         Dim data As QUABERA.Inspection = NewCase(InputType.B, "物件B-" & Guid.NewGuid().ToString("N").Substring(0, 8))
+        data.B17.Check1 = 3
         WriteCase(folder, data)
         ' The viewer copies the PDF it is given into the data folder.
         Environment.SetEnvironmentVariable("QUABERA_PDF_VIEWER", "cp -t " & folder)
 
-        Dim texts As List(Of String) = Run(data, "btnPreview_Click", Nothing, "第1面", "写真シート")
+        Dim texts As List(Of String) = Run(data, "btnPreview_Click", Nothing, "第1面", "第14面", "写真シート")
 
         Assert.Empty(texts)
         Dim pdf As String = Assert.Single(Directory.GetFiles(Path.GetTempPath(), data.Info.TatemonoName & "_*.pdf"))
         Assert.Equal("%PDF", File.ReadAllText(Path.Combine(folder, Path.GetFileName(pdf))).Substring(0, 4))
         Using book As XSSFWorkbook = Open(Path.ChangeExtension(pdf, ".xlsx"))
-            Assert.Equal({"第1面", "写真シート1", "写真シート2"}, SheetNames(book))
+            Assert.Equal({"第1面", "第14面", "写真シート1", "写真シート2"}, SheetNames(book))
             Assert.Equal(data.Info.TatemonoName, MarkerValue(book.GetSheet("第1面"), "TypeB", "**TatemonoName"))
+            Assert.Equal("■", MarkerValue(book.GetSheet("第14面"), "TypeB", "**B17_Check1_3"))
             ' Type B prints every photo (SelPict is not asked): 1 and 2 share the first page, upper
             ' and lower half; 3 opens the second.
             Dim page As ISheet = book.GetSheet("写真シート1")
